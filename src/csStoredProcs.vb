@@ -1,0 +1,3 @@
+Public Class csStoredProcs
+
+End Class
