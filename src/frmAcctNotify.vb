@@ -67,7 +67,7 @@ Public Class frmAcctNotify
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Dim strAccessPath As String = My.Application.Info.DirectoryPath + "\renrefen.mdb"
 
-        Dim strInternetPath As String = "Server=203.0.113.10,8933;Database=Emp2005Anno;User ID=sa;Password=YOUR_PASSWORD;Trusted_Connection=False"
+        Dim strInternetPath As String = My.Settings.LicenseServerConnectionString
         Dim PassTable As New DataTable("FilledTable")
         Dim strSQL As String = ""
         Dim CustomerEmail As DataRow = Nothing

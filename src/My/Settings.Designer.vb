@@ -58,6 +58,16 @@ Namespace My
                 Return CType(Me("renrefenConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1,8933;Database=Emp2005Anno;User ID=sa;Password=YOUR_PASSWORD;Trusted_Connection=False"),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
+        Public ReadOnly Property LicenseServerConnectionString() As String
+            Get
+                Return CType(Me("LicenseServerConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
