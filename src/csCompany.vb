@@ -123,9 +123,9 @@ Public Class csCompany
     dtInfo = conData.FillDataTable(sSQL)
     Return dtInfo
   End Function
-  Public Function UpdateCompany(ByVal sData As String) As Boolean
+  Public Function UpdateCompany(ByVal sData As String, ByVal ParamArray aValues() As Object) As Boolean
     Dim conData As New csData
-    conData.UpdateData(sData.ToString)
+    conData.UpdateData(sData.ToString, aValues)
     Return True
   End Function
   Public Function ActivateAdministration(ByVal lCompID As Long, ByVal sUserName As String, ByVal sPassword As String) As Boolean

@@ -30,7 +30,7 @@ Public Class csData
         End Try
     End Function
 
-    Public Function UpdateData(ByVal sSQL As String) As Boolean
+    Public Function UpdateData(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Boolean
         Dim cnUp As OleDb.OleDbConnection
         Dim cdUp As OleDb.OleDbCommand
         Try
@@ -40,6 +40,9 @@ Public Class csData
             sSQL = Replace(sSQL, "''", "NULL")
             cdUp.Connection.Open()
             cdUp.CommandText = sSQL
+            For Each oValue As Object In aValues
+                cdUp.Parameters.AddWithValue("?", oValue)
+            Next
             cdUp.ExecuteNonQuery()
             cnUp.Close()
             UpdateData = True

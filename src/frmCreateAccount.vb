@@ -141,7 +141,7 @@ Public Class frmCreateAccount
             frmActivate.Close()
 
             frmMain.GlobalForm.Show()
-            frmMain.SetHeaderInfo()
+            frmMain.GlobalForm.SetHeaderInfo()
 
             Me.Close()
         End If
