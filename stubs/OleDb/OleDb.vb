@@ -89,7 +89,7 @@ End Class
 ' Access's Format(value, style) in SQL, e.g. Format(ClockIn, "Short Date"). Mono.Data.Sqlite finds
 ' this class by its attribute and adds it to each connection it opens.
 <SqliteFunction(Name:="Format", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FormatFunction
+Friend Class FormatFunction
     Inherits SqliteFunction
 
     Public Overrides Function Invoke(ByVal args() As Object) As Object
