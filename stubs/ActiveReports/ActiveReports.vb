@@ -162,11 +162,14 @@ Namespace Global.DataDynamics.ActiveReports
     Public Class TextBox
         Inherits ARControl
         Public DataField As String = ""
+        ''' <summary>A .NET format for a value that takes one (a date, a number), e.g. M/d/yyyy.</summary>
+        Public OutputFormat As String = ""
         ''' <summary>The value shown for the row last laid out.</summary>
         Public Text As String = ""
         Friend Overrides Function Show(ByVal row As DataRow) As String
             If row IsNot Nothing AndAlso Not row.Table.Columns.Contains(DataField) Then Throw New ReportException(Name & ": the data has no column " & DataField & ".")
-            Text = If(row Is Nothing, "", row(DataField).ToString())
+            Dim value As Object = If(row Is Nothing, "", row(DataField))
+            Text = If(OutputFormat <> "" AndAlso TypeOf value Is IFormattable, DirectCast(value, IFormattable).ToString(OutputFormat, Nothing), value.ToString())
             Return Text
         End Function
     End Class
