@@ -1,7 +1,8 @@
 ' Stand-in for Infragistics.Win.UltraWinEditors.UltraDateTimeEditor: a WinForms DateTimePicker whose
-' Value may also be empty (set to "" or Nothing). MaskInput "{LOC}mm/dd/yyyy" edits a date,
-' "{LOC}hh:mm tt" a time with up/down buttons. DateTime of an empty editor is 1/1/1753, the value the
-' callers turn into Null.
+' Value may also be empty (set to "" or Nothing), until a user types or picks one. MaskInput
+' "{LOC}mm/dd/yyyy" edits a date (typed, or picked from the calendar), "{LOC}hh:mm tt" a time (typed,
+' or picked with the up/down keys and buttons). DateTime of an empty editor is 1/1/1753, the value
+' the callers turn into Null. The members that only dress it are plain properties.
 Namespace Infragistics.Win.UltraWinEditors
 
     Public Class UltraDateTimeEditor
@@ -39,7 +40,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Shadows Property Value As Object
             Get
                 If m_Empty Then Return Nothing
-                Return MyBase.Value
+                Return Shown()
             End Get
             Set(ByVal value As Object)
                 m_Setting = True
@@ -57,9 +58,16 @@ Namespace Infragistics.Win.UltraWinEditors
         Public ReadOnly Property DateTime As Date
             Get
                 If m_Empty Then Return New Date(1753, 1, 1)
-                Return MyBase.Value
+                Return Shown()
             End Get
         End Property
+
+        ' The value to the mask's precision: a date, or a time to the minute.
+        Private Function Shown() As Date
+            Dim d As Date = MyBase.Value
+            If Not Me.ShowUpDown Then Return d.Date
+            Return d.Date.AddHours(d.Hour).AddMinutes(d.Minute)
+        End Function
 
         Private Sub ShowFormat()
             If m_Empty AndAlso Not Me.Focused Then
@@ -78,8 +86,35 @@ Namespace Infragistics.Win.UltraWinEditors
             MyBase.OnValueChanged(e)
         End Sub
 
+        ' Mono's picker takes no typed hours or minutes: the digits typed into a time fill it as h, hh,
+        ' hmm or hhmm, and a or p sets the half of the day.
+        Private m_Typed As String = ""
+
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            If Me.ShowUpDown AndAlso "0123456789aApP".Contains(e.KeyChar) Then
+                Dim t As Date = MyBase.Value
+                Dim h As Integer = t.Hour Mod 12, m As Integer = t.Minute, pm As Boolean = t.Hour >= 12
+                If Char.IsDigit(e.KeyChar) Then
+                    m_Typed = If(m_Typed.Length = 4, "", m_Typed) & e.KeyChar
+                    h = CInt(m_Typed)
+                    m = 0
+                    If m_Typed.Length > 2 Then
+                        m = h Mod 100
+                        h = h \ 100
+                    End If
+                Else
+                    pm = "pP".Contains(e.KeyChar)
+                    m_Typed = ""
+                End If
+                If h <= 12 AndAlso m < 60 Then MyBase.Value = t.Date.AddHours(h Mod 12 + If(pm, 12, 0)).AddMinutes(m)
+                e.Handled = True
+            End If
+            MyBase.OnKeyPress(e)
+        End Sub
+
         ' While it has the focus an empty editor shows its fields, so that they can be typed into.
         Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
+            m_Typed = ""
             MyBase.OnGotFocus(e)
             ShowFormat()
         End Sub

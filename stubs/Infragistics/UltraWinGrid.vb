@@ -180,7 +180,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits Control
         Implements ISupportInitialize
 
-        Protected ReadOnly Grid As New DataGridView
+        Protected ReadOnly Grid As New ShownGrid With {.Owner = Me}
         Private m_DataSource As Object
         Private m_Filling As Boolean
 
@@ -245,6 +245,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 c.HeaderText = col.Key
                 c.Visible = Not col.Hidden
                 c.SortMode = DataGridViewColumnSortMode.NotSortable
+                If DisplayLayout.AutoFitColumns Then c.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill Else c.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
                 Select Case col.CellAppearance.TextHAlign
                     Case HAlign.Right : c.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     Case HAlign.Center : c.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -256,24 +257,35 @@ Namespace Infragistics.Win.UltraWinGrid
                     Grid.Rows.Add(row.Cells.ConvertAll(Function(cell) CObj(cell.Text)).ToArray)
                 Next
             End If
-            Grid.AutoSizeColumnsMode = If(DisplayLayout.AutoFitColumns, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.AllCells)
-            Grid.SelectionMode = If(DisplayLayout.Override.CellClickAction = CellClickAction.RowSelect, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.RowHeaderSelect)
+            ' A combo always chooses whole rows.
+            Grid.SelectionMode = If(DisplayLayout.Override.CellClickAction = CellClickAction.RowSelect OrElse TypeOf Me Is UltraCombo, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.RowHeaderSelect)
             Grid.ClearSelection()
             m_Filling = False
         End Sub
 
         Friend Sub SelectRow(ByVal row As UltraGridRow, ByVal selected As Boolean)
-            m_Filling = True
             For Each r As UltraGridRow In Rows
                 If r Is row Then
                     r.m_Selected = selected
                 ElseIf selected Then
                     r.m_Selected = False
                 End If
+            Next
+            ShowSelection()
+            OnSelectionChanged()
+        End Sub
+
+        ' The shown grid's selection and current row follow the rows' Selected.
+        Private Sub ShowSelection()
+            m_Filling = True
+            Dim shown As DataGridViewColumn = Grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
+            For Each r As UltraGridRow In Rows
+                If r.m_Selected AndAlso shown IsNot Nothing Then Grid.CurrentCell = Grid.Rows(r.Index).Cells(shown.Index)
+            Next
+            For Each r As UltraGridRow In Rows
                 Grid.Rows(r.Index).Selected = r.m_Selected
             Next
             m_Filling = False
-            OnSelectionChanged()
         End Sub
 
         ' A user's click or key selects rows in the shown grid.
@@ -284,6 +296,26 @@ Namespace Infragistics.Win.UltraWinGrid
             Next
             OnSelectionChanged()
         End Sub
+
+        ' Under Mono the grid moves its current cell to the first row when it gets a window or joins a
+        ' form: the rows' own selection is shown again instead.
+        Protected Class ShownGrid
+            Inherits DataGridView
+
+            Friend Owner As UltraGridBase
+
+            Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+                Owner.m_Filling = True
+                MyBase.OnBindingContextChanged(e)
+                Owner.ShowSelection()
+            End Sub
+
+            Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+                Owner.m_Filling = True
+                MyBase.OnHandleCreated(e)
+                Owner.ShowSelection()
+            End Sub
+        End Class
 
         Protected Overridable Sub OnSelectionChanged()
         End Sub
@@ -315,7 +347,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private m_SelectedRow As UltraGridRow
 
         Public Sub New()
-            Dim button As New Button With {.Text = "▼", .Dock = DockStyle.Right, .Width = 18, .TabStop = False}
+            Dim button As New Button With {.Dock = DockStyle.Right, .Width = 18, .TabStop = False}
+            AddHandler button.Paint, Sub(s, e) ControlPaint.DrawComboButton(e.Graphics, button.ClientRectangle, ButtonState.Normal)
             m_Box.ReadOnly = True
             m_Box.BackColor = Color.White
             m_Box.Dock = DockStyle.Fill
@@ -330,7 +363,7 @@ Namespace Infragistics.Win.UltraWinGrid
             m_DropDown.Items.Add(host)
             AddHandler button.Click, AddressOf ShowDropDown
             AddHandler m_Box.Click, AddressOf ShowDropDown
-            AddHandler Grid.CellMouseClick, Sub(s, e) m_DropDown.Close()
+            AddHandler Grid.CellMouseClick, AddressOf Grid_CellMouseClick
         End Sub
 
         Public Property BorderStyle As UIElementBorderStyle
@@ -363,6 +396,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Grid.Width = Math.Max(Width, Grid.Width)
             m_DropDown.Items(0).Size = Grid.Size
             m_DropDown.Show(Me, New Point(0, Height))
+        End Sub
+
+        ' A click on a row in the dropped-down grid chooses it.
+        Private Sub Grid_CellMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
+            If e.RowIndex >= 0 Then Rows(e.RowIndex).Selected = True
+            m_DropDown.Close()
         End Sub
 
         Protected Overrides Sub OnSelectionChanged()
