@@ -51,7 +51,7 @@ Public Class ReportTests
         Assert.Equal("Employee:     Boss, Ann", lines(1))
         Assert.Equal("Pay Period:   12/7/2026             To: 12/11/2026", lines(2))
         Assert.Equal("Overtime:     OT Caclulated at 1.5x for over 8 Hours a a day and 2.0x over 12 hours a day", lines(4))
-        Assert.Equal("Regular:      16 Hrs      1.5x OT:  6 Hrs         2.0x OT:  1 Hrs", lines(6))
+        Assert.Equal("Regular:      16 Hrs      1.5x OT:  6 Hrs         2.0x OT:  1 Hrs", lines(7))
         Assert.Equal({"12/8/2026      8:00 AM        12/8/2026      6:00 PM        10      0",
                       "12/9/2026      7:00 AM        12/9/2026      8:00 PM        13      0"}, lines.Skip(lines.Count - 2))
     End Sub
