@@ -131,12 +131,19 @@ Namespace PureComponents.NicePanel
     Public Class NicePanel
         Inherits Panel
 
-        Private ReadOnly m_Header As New Label With {.Dock = DockStyle.Top, .Height = 26, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.FromArgb(9, 42, 127), .ForeColor = Color.White, .Font = New Font("Microsoft Sans Serif", 9.75!, FontStyle.Bold)}
-        Private ReadOnly m_Footer As New Label With {.Dock = DockStyle.Bottom, .Height = 20, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.FromArgb(102, 145, 215), .ForeColor = Color.White}
+        Private ReadOnly m_Header As New Label With {.Height = 26, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.FromArgb(9, 42, 127), .ForeColor = Color.White, .Font = New Font("Microsoft Sans Serif", 9.75!, FontStyle.Bold)}
+        Private ReadOnly m_Footer As New Label With {.Height = 20, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = Color.FromArgb(102, 145, 215), .ForeColor = Color.White}
 
         Public Sub New()
             Controls.Add(m_Header)
             Controls.Add(m_Footer)
+        End Sub
+
+        ' Header and footer lie over the top and bottom of the panel, where the forms leave room.
+        Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            m_Header.SetBounds(0, 0, Width, m_Header.Height)
+            m_Footer.SetBounds(0, Height - m_Footer.Height, Width, m_Footer.Height)
         End Sub
 
         Public Property HeaderText As String
@@ -157,13 +164,11 @@ Namespace PureComponents.NicePanel
             End Set
         End Property
 
-        ' Header and footer stay last among the children, so that they dock first, at the edges.
+        ' Header and footer stay in front of the controls the form puts in the panel.
         Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
             MyBase.OnControlAdded(e)
-            If m_Footer IsNot Nothing AndAlso e.Control IsNot m_Header AndAlso e.Control IsNot m_Footer Then
-                Controls.SetChildIndex(m_Header, Controls.Count - 1)
-                Controls.SetChildIndex(m_Footer, Controls.Count - 1)
-            End If
+            m_Header.BringToFront()
+            m_Footer.BringToFront()
         End Sub
 
         Public Property CollapseButton As Boolean
