@@ -1,0 +1,77 @@
+Imports System.Reflection
+Imports RenreFen
+
+' Current Logged In and Edit Employee Time, opened as frmMain opens them, on the seeded data file
+' with Ann Boss (971), Bo Cole (972) and Di Ames (973).
+<Collection("Program folder")>
+Public Class PunchListTests
+    Implements IDisposable
+
+    Private ReadOnly dialogs As New Dialogs
+    Private ReadOnly data As New csData
+
+    Public Sub New()
+        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
+        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
+        data.UpdateData("UPDATE tblEmpEmployees SET Firstname = 'Ann', Lastname = 'Boss' WHERE EmpID = 971")
+        data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, Active) VALUES (972, 1, 'Bo', 'Cole', True)")
+        data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, Active) VALUES (973, 1, 'Di', 'Ames', True)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dialogs.Dispose()
+        Assert.Empty(dialogs.Messages)
+    End Sub
+
+    Private Sub Punch(ByVal lEmpID As Long, ByVal dIn As Date, Optional ByVal dOut As Date = Nothing)
+        data.UpdateData("INSERT INTO tblRenreFen (EmpID, ClockIn, ClockOut, TransTypeID) VALUES (" & lEmpID & ", '" & dIn.ToString & "', " & If(dOut = Nothing, "Null", "'" & dOut.ToString & "'") & ", 0)")
+    End Sub
+
+    <Fact>
+    Public Sub CurrentLoggedInListsTheEmployeesWithAnOpenPunch()
+        Punch(971, #12/14/2026 8:00:00 AM#)
+        Punch(972, #12/14/2026 8:00:00 AM#, #12/14/2026 4:00:00 PM#)
+        Punch(973, #12/14/2026 9:15:00 AM#)
+        Dim shown As List(Of String) = Nothing
+        dialogs.Answer(Of frmCurrent)(Sub(f)
+                                          shown = f.lstCurrent.Rows.Select(Function(r) r.Cells(1).Text & " " & r.Cells(2).Text).ToList()
+                                          f.cmdCancel.PerformClick()
+                                      End Sub)
+        frmCurrent.GlobalForm.ShowDialog()
+        Assert.Equal({"Ames, Di 12/14/2026", "Boss, Ann 12/14/2026"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub EditEmployeeTimeListsTheChosenEmployeesPunchesInTheRangeAndDeletesOne()
+        Punch(971, #12/8/2026 8:00:00 AM#, #12/8/2026 4:00:00 PM#)
+        Punch(971, #12/10/2026 8:00:00 AM#, #12/10/2026 4:00:00 PM#)
+        Punch(971, #12/12/2026 8:00:00 AM#, #12/12/2026 4:00:00 PM#)
+        Punch(972, #12/9/2026 8:00:00 AM#, #12/9/2026 4:00:00 PM#)
+        Dim listed As Func(Of frmEditTimes, String()) = Function(f) f.lstEditTimes.Rows.Select(Function(r) r.Cells(2).Text & " " & r.Cells(3).Text).ToArray()
+        Dim before As String() = Nothing, after As String() = Nothing
+        dialogs.MessageAnswer = DialogResult.Yes
+        dialogs.Answer(Of frmEditTimes)(Sub(f)
+                                            f.dtFrom.Value = #12/7/2026#
+                                            f.dtTo.Value = #12/11/2026#
+                                            f.ucEmployees.Rows.First(Function(r) r.Cells(0).Text = "Boss, Ann").Selected = True
+                                            f.cmdRefreshList.PerformClick()
+                                            before = listed(f)
+                                            ' The user clicks the second punch, then Delete Punch; its message boxes are
+                                            ' answered once this answer has returned.
+                                            f.lstEditTimes.Rows(1).Selected = True
+                                            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.lstEditTimes, {EventArgs.Empty})
+                                            f.BeginInvoke(Sub()
+                                                              f.cmdDelete.PerformClick()
+                                                              after = listed(f)
+                                                              f.cmdCancel.PerformClick()
+                                                          End Sub)
+                                        End Sub)
+        frmEditTimes.GlobalForm.ShowDialog()
+        Assert.Equal({"Boss, Ann 12/8/2026", "Boss, Ann 12/10/2026"}, before)
+        Assert.Equal({"Boss, Ann 12/8/2026"}, after)
+        Assert.Equal({"Are you sure that you want to delete the selected record?", "Transaction was succefully Deleted"}, dialogs.Messages)
+        Assert.Equal(3, data.FillDataTable("SELECT PlaceHolder FROM tblRenreFen").Rows.Count)
+        dialogs.Messages.Clear()
+    End Sub
+
+End Class
