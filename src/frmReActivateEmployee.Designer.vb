@@ -19,6 +19,7 @@ Partial Class frmReActivateEmployee
         Dim HeaderImage1 As PureComponents.NicePanel.HeaderImage = New PureComponents.NicePanel.HeaderImage
         Me.npReActivate = New PureComponents.NicePanel.NicePanel
         Me.lstEmployees = New Infragistics.Win.UltraWinGrid.UltraGrid
+        Me.Panel1 = New System.Windows.Forms.Panel
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.cmdCancel = New Infragistics.Win.Misc.UltraButton
         Me.cmdReActivate = New Infragistics.Win.Misc.UltraButton
@@ -31,6 +32,7 @@ Partial Class frmReActivateEmployee
         '
         Me.npReActivate.Controls.Add(Me.lstEmployees)
         Me.npReActivate.Controls.Add(Me.Panel2)
+        Me.npReActivate.Controls.Add(Me.Panel1)
         Me.npReActivate.Dock = System.Windows.Forms.DockStyle.Fill
         HeaderImage1.Image = My.Resources.Resources.Folder_users_2
         Me.npReActivate.HeaderImage = HeaderImage1
@@ -45,13 +47,19 @@ Partial Class frmReActivateEmployee
         Me.lstEmployees.Name = "lstEmployees"
         Me.lstEmployees.TabIndex = 0
         '
+        'Panel1
+        '
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(520, 41)
+        '
         'Panel2
         '
         Me.Panel2.Controls.Add(Me.cmdCancel)
         Me.Panel2.Controls.Add(Me.cmdReActivate)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(520, 61)
+        Me.Panel2.Size = New System.Drawing.Size(520, 81)
         '
         'cmdCancel
         '
@@ -89,6 +97,7 @@ Partial Class frmReActivateEmployee
     End Sub
     Friend WithEvents npReActivate As PureComponents.NicePanel.NicePanel
     Friend WithEvents lstEmployees As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents cmdCancel As Infragistics.Win.Misc.UltraButton
     Friend WithEvents cmdReActivate As Infragistics.Win.Misc.UltraButton
