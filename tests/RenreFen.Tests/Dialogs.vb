@@ -7,12 +7,17 @@ Public Class Dialogs
 
     Public ReadOnly Messages As New List(Of String)
     Public MessageAnswer As DialogResult = DialogResult.OK
-    Private ReadOnly answers As New Dictionary(Of Type, Action(Of Form))
+    Private ReadOnly answers As New Dictionary(Of String, Action(Of Form))
     Private ReadOnly seen As New HashSet(Of Form)
     Private WithEvents tick As New Timer With {.Interval = 50, .Enabled = True}
 
     Public Sub Answer(Of T As Form)(ByVal action As Action(Of T))
-        answers(GetType(T)) = Sub(f) action(DirectCast(f, T))
+        Answer(GetType(T).Name, Sub(f) action(DirectCast(f, T)))
+    End Sub
+
+    ' A window known only by its type's name, such as the file dialog's ("DialogForm").
+    Public Sub Answer(ByVal sTypeName As String, ByVal action As Action(Of Form))
+        answers(sTypeName) = action
     End Sub
 
     Private Sub tick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tick.Tick
@@ -20,8 +25,8 @@ Public Class Dialogs
             If f.GetType.Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = MessageAnswer
-            ElseIf f.Modal AndAlso answers.ContainsKey(f.GetType) AndAlso seen.Add(f) Then
-                answers(f.GetType)(f)
+            ElseIf f.Modal AndAlso answers.ContainsKey(f.GetType.Name) AndAlso seen.Add(f) Then
+                answers(f.GetType.Name)(f)
             End If
         Next
     End Sub

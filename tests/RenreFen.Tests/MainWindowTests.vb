@@ -240,6 +240,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub NetworkSetupPointsTheProgramAtAnotherDataFile()
+        Dim sOther As String = Path.Combine(Application.StartupPath, "other", "renrefen.mdb")
+        Directory.CreateDirectory(Path.GetDirectoryName(sOther))
+        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), sOther, True)
+        ActivateAdmin("renrefen", "password")
+        dialogs.Answer("DialogForm", Sub(f)
+                                         f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = sOther
+                                         f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                     End Sub)
+        Dim sShown As String = ""
+        dialogs.Answer(Of frmNetSetup)(Sub(f) f.BeginInvoke(Sub()
+                                                                 f.cmdBrowse.PerformClick()
+                                                                 sShown = f.txtLocation.Text
+                                                                 f.cmdCancel.PerformClick()
+                                                             End Sub))
+        ClickItem("Network Setup")
+        Assert.Equal(sOther, sShown)
+        Assert.Equal("", New csCompany().GetCompanyName(1))
+        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
+        Assert.Equal("RenreFen", New csCompany().GetCompanyName(1))
+    End Sub
+
+    <Fact>
     Public Sub ChecksTheHoursOfTheEmailAddressGiven()
         data.UpdateData("INSERT INTO [tblRenreFen] ([EmpID], [Clockin], [ClockOut], [TransTypeID]) VALUES (971, '" & Today.AddHours(8).ToString & "', '" & Today.AddHours(10.5).ToString & "', 0)")
         dialogs.Answer(Of frmSSN)(Sub(f)
