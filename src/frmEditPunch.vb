@@ -101,6 +101,7 @@ Friend Class frmEditPunch
 
         sSQL = Replace(sSQL, "' '", "NULL")
         sSQL = Replace(sSQL, "'1/1/1753 1 00:00:00'", "Null")
+        sSQL = Replace(sSQL, " 1 ", " ")
 
         ' The SQL is built first but only runs when an in date was entered. Otherwise the form
         ' stays open with a warning.

@@ -74,4 +74,23 @@ Public Class PunchListTests
         dialogs.Messages.Clear()
     End Sub
 
+    <Fact>
+    Public Sub AddPunchStoresTheDatesAndTimesEntered()
+        dialogs.Answer(Of frmEditPunch)(Sub(f)
+                                            f.ucEmployees.Rows.First(Function(r) r.Cells(1).Text = "972").Selected = True
+                                            f.dtFrom.Value = #3/5/2026#
+                                            f.dtIn.Value = #3/5/2026 8:00:00 AM#
+                                            f.dtTo.Value = #3/5/2026#
+                                            f.dtOut.Value = #3/5/2026 4:30:00 PM#
+                                            f.cmdSaveExit.PerformClick()
+                                        End Sub)
+        dialogs.Answer(Of frmEditTimes)(Sub(f) f.BeginInvoke(Sub()
+                                                                  f.cmdAddPunch.PerformClick()
+                                                                  f.cmdCancel.PerformClick()
+                                                              End Sub))
+        frmEditTimes.GlobalForm.ShowDialog()
+        Dim dr As DataRow = data.FillDataTable("SELECT ClockIn, ClockOut FROM tblRenreFen WHERE EmpID = 972").Rows(0)
+        Assert.Equal({#3/5/2026 8:00:00 AM#, #3/5/2026 4:30:00 PM#}, {dr(0), dr(1)})
+    End Sub
+
 End Class
