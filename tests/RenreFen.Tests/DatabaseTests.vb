@@ -10,8 +10,7 @@ Public Class DatabaseTests
 
     ' Each test starts from a freshly seeded data file, with the account set up as frmCreateAccount does it.
     Public Sub New()
-        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
-        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
+        FreshDataFile()
         data = New csData
         Assert.True(data.UpdateData("UPDATE tblEmpEmployees SET  Firstname = ""Ann"" , Lastname = ""Boss"" , EmailAddr = ""ann@shop.com"" , EmpPassword = ""pw"" WHERE (((tblEmpEmployees.EmpID)=971)) "))
     End Sub

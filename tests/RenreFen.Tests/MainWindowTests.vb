@@ -13,9 +13,8 @@ Public Class MainWindowTests
     Private ReadOnly main As frmMain
 
     Public Sub New()
-        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
+        FreshDataFile()
         File.Delete(Path.Combine(Application.StartupPath, "RenreFen.dll"))
-        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
         data = New csData
         main = Start(Sub()
                          WaitFor(Function() Application.OpenForms.OfType(Of frmCreateAccount).Any)

@@ -11,8 +11,7 @@ Public Class PunchListTests
     Private ReadOnly data As New csData
 
     Public Sub New()
-        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
-        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
+        FreshDataFile()
         data.UpdateData("UPDATE tblEmpEmployees SET Firstname = 'Ann', Lastname = 'Boss' WHERE EmpID = 971")
         data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, Active) VALUES (972, 1, 'Bo', 'Cole', True)")
         data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, Active) VALUES (973, 1, 'Di', 'Ames', True)")

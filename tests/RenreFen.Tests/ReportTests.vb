@@ -11,8 +11,7 @@ Public Class ReportTests
     Private ReadOnly dialogs As New Dialogs
 
     Public Sub New()
-        File.Delete(Path.Combine(Application.StartupPath, "DataLocation.txt"))
-        File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
+        FreshDataFile()
         Dim data As New csData
         data.UpdateData("UPDATE tblEmpEmployees SET Firstname = 'Ann', Lastname = 'Boss' WHERE EmpID = 971")
         data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, Active) VALUES (972, 1, 'Bo', 'Cole', True)")
