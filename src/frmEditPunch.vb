@@ -147,7 +147,7 @@ Friend Class frmEditPunch
         sSQL = sSQL & ", ClockOut = #" & sDateOut & " " & sTimeOut & "#"
         sSQL = sSQL & " Where PlaceHolder = " & frmEditTimes.GlobalForm.lPlaceHolder
         sSQL = Replace(sSQL, "' '", "NULL")
-        sSQL = Replace(sSQL, "'1/1/1753 1 00:00:00'", "Null")
+        sSQL = Replace(sSQL, "#1/1/1753 1 00:00:00#", "Null")
         sSQL = Replace(sSQL, " 1 ", " ")
         sSQL = Replace(sSQL, " 2 ", " ")
 

@@ -39,6 +39,7 @@ Friend Class frmEditTimes
 
 		If lstEditTimes.Rows.Count <> 0 Then
 			lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text.ToString
+			frmEditPunch.GlobalForm.sEmpEditPunch = lstEditTimes.Selected.Rows(0).Cells(1).Value
 			frmEditPunch.GlobalForm.ShowDialog()
 		Else
 			lPlaceHolder = 0

@@ -86,8 +86,9 @@ Namespace Infragistics.Win.UltraWinEditors
             MyBase.OnValueChanged(e)
         End Sub
 
-        ' Mono's picker takes no typed hours or minutes: the digits typed into a time fill it as h, hh,
-        ' hmm or hhmm, and a or p sets the half of the day.
+        ' Mono's picker takes no typed hours or minutes, nor a date typed whole: the digits typed into a
+        ' time fill it as h, hh, hmm or hhmm, and a or p sets the half of the day; a date is taken once it
+        ' reads m/d/yyyy or mmddyyyy. Mono's own handling is kept off the keys taken here.
         Private m_Typed As String = ""
 
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
@@ -108,8 +109,16 @@ Namespace Infragistics.Win.UltraWinEditors
                 End If
                 If h <= 12 AndAlso m < 60 Then MyBase.Value = t.Date.AddHours(h Mod 12 + If(pm, 12, 0)).AddMinutes(m)
                 e.Handled = True
+            ElseIf Not Me.ShowUpDown AndAlso "0123456789/".Contains(e.KeyChar) Then
+                m_Typed = If(m_Typed.Length = 10, "", m_Typed) & e.KeyChar
+                Dim d As Date
+                If Date.TryParseExact(m_Typed, {"M/d/yyyy", "MMddyyyy"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) AndAlso d >= Me.MinDate Then
+                    MyBase.Value = d
+                    m_Typed = ""
+                End If
+                e.Handled = True
             End If
-            MyBase.OnKeyPress(e)
+            If Not e.Handled Then MyBase.OnKeyPress(e)
         End Sub
 
         ' While it has the focus an empty editor shows its fields, so that they can be typed into.

@@ -74,26 +74,26 @@ Public Class PunchListTests
     End Sub
 
     <Fact>
-    Public Sub EditPunchChangesTheChosenPunch()
-        Punch(973, #3/2/2026 9:00:00 AM#)
+    Public Sub EditPunchShowsTheChosenPunchAndSavesAnOpenOneWithoutClockOut()
+        Punch(972, #3/2/2026 9:00:00 AM#)
         Dim sLoaded As String = ""
         dialogs.Answer(Of frmEditPunch)(Sub(f)
-                                            sLoaded = f.dtFrom.DateTime.ToShortDateString & " " & f.dtIn.DateTime.ToShortTimeString & " " & f.dtOut.Value
-                                            f.dtTo.Value = #3/3/2026#
-                                            f.dtOut.Value = #3/3/2026 1:15:00 AM#
+                                            sLoaded = f.ucEmployees.SelectedRow.Cells(0).Text & " " & f.dtFrom.DateTime.ToShortDateString & " " & f.dtIn.DateTime.ToShortTimeString & " " & f.dtOut.Value
+                                            f.dtIn.Value = #3/2/2026 1:15:00 AM#
                                             f.cmdSaveExit.PerformClick()
                                         End Sub)
         dialogs.Answer(Of frmEditTimes)(Sub(f) f.BeginInvoke(Sub()
                                                                   f.dtFrom.Value = #3/1/2026#
+                                                                  f.ucEmployees.Rows.First(Function(r) r.Cells(0).Text = "Cole, Bo").Selected = True
                                                                   f.cmdRefreshList.PerformClick()
                                                                   f.lstEditTimes.Rows(0).Selected = True
                                                                   f.cmdEdit.PerformClick()
                                                                   f.cmdCancel.PerformClick()
                                                               End Sub))
         frmEditTimes.GlobalForm.ShowDialog()
-        Assert.Equal("3/2/2026 9:00 AM ", sLoaded)
+        Assert.Equal("Cole, Bo 3/2/2026 9:00 AM ", sLoaded)
         Dim dr As DataRow = data.FillDataTable("SELECT ClockIn, ClockOut FROM tblRenreFen").Rows(0)
-        Assert.Equal({#3/2/2026 9:00:00 AM#, #3/3/2026 1:15:00 AM#}, {dr(0), dr(1)})
+        Assert.Equal({#3/2/2026 1:15:00 AM#, DBNull.Value}, {dr(0), dr(1)})
     End Sub
 
     <Fact>
