@@ -81,7 +81,7 @@ Friend Class frmMain
             MessageBox.Show("You must first select an Employee to clock them in.")
 
         'Is the password is correct?
-        ElseIf CheckEmpPassword() = True Then
+        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) = True Then
             DayDateTime = "INSERT INTO [tblRenreFen] "
             DayDateTime &= "([EmpID], [Clockin] ,[TransTypeID]) "
             DayDateTime &= "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & ", '" & Now.ToString & "',0 )"
@@ -110,7 +110,7 @@ Friend Class frmMain
             MessageBox.Show("You must first select an Employee to clock them in.")
 
         'Is the password is correct?
-        ElseIf CheckEmpPassword() = True Then
+        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) = True Then
             'Now we need to find what the PlaceHolder number is for the last entry of punched in time
             Dim dt As New DataTable("Employee")
 
@@ -146,7 +146,7 @@ Friend Class frmMain
 
     End Sub
 
-    Private Shadows Function CheckEmpPassword() As Boolean
+    Private Shadows Function CheckEmpPassword(ByVal sCheckEmpID As String) As Boolean
         CheckEmpPassword = True
 
         If Me.UsePin = True Then
@@ -160,7 +160,7 @@ Friend Class frmMain
             frmPin.GlobalForm.ShowDialog()
 
             CheckEmpPassword = True
-            sDLookup = "Select Count(EmpID) From tblEmpEmployees  WHERE EmpID = " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " and EmpPassword = '" & Replace(sPin, "'", "''") & "'"
+            sDLookup = "Select Count(EmpID) From tblEmpEmployees  WHERE EmpID = " & sCheckEmpID & " and EmpPassword = '" & Replace(sPin, "'", "''") & "'"
             dtDlookup = c.FillDataTable(sDLookup)
             drDLookup = dtDlookup.Rows(0)
             If drDLookup(0).ToString <> "1" Then
@@ -311,7 +311,7 @@ Friend Class frmMain
             End If
 
             'Is the password is correct?
-            If CheckEmpPassword() = True Then
+            If CheckEmpPassword(sEmpID) = True Then
                 'Lets test to see if the employee has a clock in time
 
                 sSql = "SELECT PlaceHolder FROM tblRenreFen WHERE EmpID = " & sEmpID & " AND ClockOut Is Null"

@@ -73,6 +73,8 @@ Public Class frmOptions
             CDate(cboBeginHour.SelectedRow.Cells(0).Text & ":" & cboBeginMinute.SelectedRow.Cells(0).Text _
                   & " " & cboBeginAMPM.SelectedRow.Cells(0).Text), _
             IIf(optUseList.Checked, 1, 0), IIf(optPasswordYes.Checked, 1, 0))
+        frmMain.GlobalForm.UseList = optUseList.Checked
+        frmMain.GlobalForm.UsePin = optPasswordYes.Checked
 
         GlobalForm = Nothing
         Me.Close()

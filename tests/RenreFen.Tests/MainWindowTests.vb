@@ -83,6 +83,19 @@ Public Class MainWindowTests
         main.cmdShowHide.PerformClick()
     End Sub
 
+    ' A user's username typed into the main window's box, then Enter.
+    Private Sub EnterUsername(ByVal sText As String)
+        main.txtEmailAddress.Text = sText
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.txtEmailAddress, {New KeyEventArgs(Keys.Return)})
+    End Sub
+
+    Private Sub AnswerPin(ByVal sPin As String)
+        dialogs.Answer(Of frmPin)(Sub(f)
+                                      f.txtPin.Text = sPin
+                                      f.cmdOK.PerformClick()
+                                  End Sub)
+    End Sub
+
     Private Function Scalar(ByVal sSQL As String) As String
         Return data.FillDataTable(sSQL).Rows(0)(0).ToString
     End Function
@@ -107,19 +120,13 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ClocksInAndOutFromTheListWithThePin()
         main.UsePin = True
-        dialogs.Answer(Of frmPin)(Sub(f)
-                                      f.txtPin.Text = "wrong"
-                                      f.cmdOK.PerformClick()
-                                  End Sub)
+        AnswerPin("wrong")
         ClickEmployee("Employee, Joe ")
         main.cmdClockin.PerformClick()
         Assert.Equal("The Password you entered was invalid.", dialogs.Messages.Last)
         Assert.Equal("0", Scalar("SELECT Count(*) FROM tblRenreFen"))
 
-        dialogs.Answer(Of frmPin)(Sub(f)
-                                      f.txtPin.Text = "password"
-                                      f.cmdOK.PerformClick()
-                                  End Sub)
+        AnswerPin("password")
         ClickEmployee("Employee, Joe ")
         main.cmdClockin.PerformClick()
         Assert.StartsWith("Employee 971 was Clock In at", dialogs.Messages.Last)
@@ -134,17 +141,28 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ClocksInAndOutByEmailAddress()
-        Dim enter = Sub(sText As String)
-                        main.txtEmailAddress.Text = sText
-                        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.txtEmailAddress, {New KeyEventArgs(Keys.Return)})
-                    End Sub
-        enter("nobody")
+        EnterUsername("nobody")
         Assert.StartsWith("The EmailAddress / Username you have typed in can not be found", dialogs.Messages.Last)
-        enter("renrefen")
+        EnterUsername("renrefen")
         Assert.StartsWith("Employee Joe  Employee was Clock In at", dialogs.Messages.Last)
-        enter("renrefen")
+        EnterUsername("renrefen")
         Assert.StartsWith("Employee Joe  Employee was Clock OUT at", dialogs.Messages.Last)
         Assert.Equal("1", Scalar("SELECT Count(*) FROM tblRenreFen WHERE EmpID = 971 AND ClockOut Is Not Null"))
+    End Sub
+
+    <Fact>
+    Public Sub ClockingByUsernameChecksThatEmployeesOwnPin()
+        data.UpdateData("INSERT INTO tblEmpEmployees (EmpID, CompanyID, Firstname, Lastname, EmailAddr, EmpPassword, Active) VALUES (975, 1, 'Alice', 'Young', 'alice', '4321', True)")
+        main.UsePin = True
+        AnswerPin("password") ' Joe's, the row the hidden list holds
+        EnterUsername("alice")
+        Assert.Equal("The Password you entered was invalid.", dialogs.Messages.Last)
+        Assert.Equal("0", Scalar("SELECT Count(*) FROM tblRenreFen"))
+
+        AnswerPin("4321")
+        EnterUsername("alice")
+        Assert.StartsWith("Employee Alice Young was Clock In at", dialogs.Messages.Last)
+        Assert.Equal("1", Scalar("SELECT Count(*) FROM tblRenreFen WHERE EmpID = 975"))
     End Sub
 
     <Fact>
@@ -236,6 +254,14 @@ Public Class MainWindowTests
                                       End Sub)
         ClickItem("System Options")
         Assert.Equal(New Object() {"Acme", True, "5 Min", True, True, "Monday", "08:30 PM", True, True}, aRead)
+
+        ' Without a restart, de-activating shows the username screen and the next clock-in asks for the PIN.
+        main.cmdShowHide.PerformClick()
+        Assert.True(main.pnMainSSN.Visible)
+        AnswerPin("wrong")
+        EnterUsername("renrefen")
+        Assert.Equal("The Password you entered was invalid.", dialogs.Messages.Last)
+        Assert.Equal("0", Scalar("SELECT Count(*) FROM tblRenreFen"))
     End Sub
 
     <Fact>
