@@ -88,7 +88,8 @@ Namespace Infragistics.Win.UltraWinEditors
 
         ' Mono's picker takes no typed hours or minutes, nor a date typed whole: the digits typed into a
         ' time fill it as h, hh, hmm or hhmm, and a or p sets the half of the day; a date is taken once it
-        ' reads m/d/yyyy or mmddyyyy. Mono's own handling is kept off the keys taken here.
+        ' reads m/d/yyyy or mmddyyyy. Digits typed into a date also go to Mono's own handling first, which
+        ' fills the part that is selected.
         Private m_Typed As String = ""
 
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
@@ -110,15 +111,16 @@ Namespace Infragistics.Win.UltraWinEditors
                 If h <= 12 AndAlso m < 60 Then MyBase.Value = t.Date.AddHours(h Mod 12 + If(pm, 12, 0)).AddMinutes(m)
                 e.Handled = True
             ElseIf Not Me.ShowUpDown AndAlso "0123456789/".Contains(e.KeyChar) Then
+                MyBase.OnKeyPress(e)
                 m_Typed = If(m_Typed.Length = 10, "", m_Typed) & e.KeyChar
                 Dim d As Date
                 If Date.TryParseExact(m_Typed, {"M/d/yyyy", "MMddyyyy"}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) AndAlso d >= Me.MinDate Then
                     MyBase.Value = d
                     m_Typed = ""
                 End If
-                e.Handled = True
+                Return
             End If
-            If Not e.Handled Then MyBase.OnKeyPress(e)
+            MyBase.OnKeyPress(e)
         End Sub
 
         ' While it has the focus an empty editor shows its fields, so that they can be typed into.

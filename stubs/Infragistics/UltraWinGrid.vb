@@ -343,7 +343,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits UltraGridBase
 
         Private ReadOnly m_Box As New TextBox
-        Private ReadOnly m_DropDown As New ToolStripDropDown
+        Private ReadOnly m_DropDown As New DropDown
         Private m_SelectedRow As UltraGridRow
 
         Public Sub New()
@@ -401,8 +401,18 @@ Namespace Infragistics.Win.UltraWinGrid
         ' A click on a row in the dropped-down grid chooses it.
         Private Sub Grid_CellMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs)
             If e.RowIndex >= 0 Then Rows(e.RowIndex).Selected = True
-            m_DropDown.Close()
+            m_DropDown.CloseOnChoice()
         End Sub
+
+        ' Mono's drop-down keeps the keyboard when it is closed by a call, until an item click hands it back.
+        Private Class DropDown
+            Inherits ToolStripDropDown
+
+            Public Sub CloseOnChoice()
+                OnItemClicked(New ToolStripItemClickedEventArgs(Items(0)))
+                Close(ToolStripDropDownCloseReason.ItemClicked)
+            End Sub
+        End Class
 
         Protected Overrides Sub OnSelectionChanged()
             m_SelectedRow = Rows.Find(Function(r) r.Selected)
