@@ -44,7 +44,7 @@ Public Class csCompany
     Dim dtMinutes As New DataTable("Minutes")
     Dim i As Integer = 0
     dtMinutes.Columns.Add("Minute")
-    For i = 0 To 60
+    For i = 0 To 59
       If i <= 9 Then
         dtMinutes.Rows.Add(New Object() {"0" + i.ToString})
       Else
@@ -125,8 +125,7 @@ Public Class csCompany
   End Function
   Public Function UpdateCompany(ByVal sData As String, ByVal ParamArray aValues() As Object) As Boolean
     Dim conData As New csData
-    conData.UpdateData(sData.ToString, aValues)
-    Return True
+    Return conData.UpdateData(sData.ToString, aValues)
   End Function
   Public Function ActivateAdministration(ByVal lCompID As Long, ByVal sUserName As String, ByVal sPassword As String) As Boolean
     Dim conData As New csData
@@ -135,6 +134,7 @@ Public Class csCompany
     dtChk = conData.FillDataTable("SELECT Count(EmpID) " & vbTab & "FROM tblEmpEmployees " & vbTab & "Where" & vbTab & "[IsSup] = True " & vbTab & vbTab & vbTab & _
                                   "and [EmailAddr] = '" & sUserName.ToString.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & _
                                   "and [EmpPassword] =  '" & sPassword.ToString.Replace("'", "''") & "'")
+    If dtChk Is Nothing Then Return False
     drChk = dtChk.Rows(0)
     If drChk(0).ToString <> "0" Then
       Return True

@@ -23,6 +23,7 @@ Public Class csData
                 MessageBox.Show("RenreFen was not able to connect to your server and will connect locally.", "Network Connection", MessageBoxButtons.OK)
                 Err.Clear()
                 sLocation = My.Application.Info.DirectoryPath & "\renrefen.mdb"
+                sConn = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sLocation & ";Persist Security Info=False"
             ElseIf Err.Number <> 0 Then
                 MessageBox.Show(Err.Number & " " & Err.Description)
                 Err.Clear()
@@ -37,7 +38,8 @@ Public Class csData
             cnUp = New OleDb.OleDbConnection(sConn)
             cdUp = New OleDb.OleDbCommand("", cnUp)
 
-            sSQL = Replace(sSQL, "''", "NULL")
+            ' An empty text literal ('') becomes NULL; a doubled apostrophe inside a text stays.
+            sSQL = System.Text.RegularExpressions.Regex.Replace(sSQL, "'(?:[^']|'')*'", Function(m) If(m.Value = "''", "NULL", m.Value))
             cdUp.Connection.Open()
             cdUp.CommandText = sSQL
             For Each oValue As Object In aValues
@@ -49,6 +51,8 @@ Public Class csData
         Catch
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            If cnUp IsNot Nothing Then cnUp.Close()
         End Try
     End Function
 

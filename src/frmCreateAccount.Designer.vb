@@ -258,7 +258,8 @@ Partial Class frmCreateAccount
         Me.txtPassconfirm.Name = "txtPassconfirm"
         Me.txtPassconfirm.Size = New System.Drawing.Size(198, 23)
         Me.txtPassconfirm.TabIndex = 5
-        Me.txtPassconfirm.Text = "password"
+        Me.txtPassconfirm.PasswordChar = "#"c
+        Me.txtPassconfirm.Text = ""
         '
         'Label11
         '
@@ -278,7 +279,8 @@ Partial Class frmCreateAccount
         Me.txtAdminPassword.Name = "txtAdminPassword"
         Me.txtAdminPassword.Size = New System.Drawing.Size(198, 23)
         Me.txtAdminPassword.TabIndex = 4
-        Me.txtAdminPassword.Text = "password"
+        Me.txtAdminPassword.PasswordChar = "#"c
+        Me.txtAdminPassword.Text = ""
         '
         'Label10
         '

@@ -109,6 +109,9 @@ Public Class frmCreateAccount
         If Me.txtAdminPassword.Text = "" Then
             MessageBox.Show("Please select a Password.")
             Me.txtAdminPassword.Select()
+        ElseIf Me.txtPassconfirm.Text <> Me.txtAdminPassword.Text Then
+            MessageBox.Show("The Confirm Password does not match the Admin Password.")
+            Me.txtPassconfirm.Select()
         ElseIf Me.txtCompanyName.Text = "" Then
             MessageBox.Show("Please enter your company name.")
             Me.txtCompanyName.Select()

@@ -82,11 +82,11 @@ Friend Class frmEditTimes
 		Dim dTable As New DataTable("Employees")
 
 		Dim strSQL As String = ""
-		Dim FromDate As String = dtFrom.DateTime.Date.ToString
-		Dim ToDate As String = dtTo.DateTime.Date.ToString
+		' US date text in any culture, as the # date literals below are read.
+		Dim FromDate As String = dtFrom.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
+		Dim ToDate As String = dtTo.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
 
-		' Widens the range to whole days, so 3/10 becomes 3/10 11:59:59 PM. It only takes effect
-		' when the culture writes midnight as "12:00:00 AM".
+		' Widens the range to whole days, so 3/10 becomes 3/10 11:59:59 PM.
 		FromDate = FromDate.Replace("12:00:00 AM", "12:00:01 AM")
 		ToDate = ToDate.Replace("12:00:00 AM", "11:59:59 PM")
 
@@ -157,6 +157,9 @@ Friend Class frmEditTimes
 				End If
 				lCounter = lCounter + 1
 			End While
+			' The punch is no longer listed (deleted or filtered out), so the first row is taken.
+			lPlaceHolder = 0
+			SelectPerson()
 			If ucEmployees.Text = "" Then ucEmployees.Rows(0).Selected = True
 		End If
 	End Sub

@@ -48,12 +48,12 @@ Friend Class frmEmpCheck
     Dim CalcModule As New csCalcTime
     Dim date1, date2 As String
 
-    date1 = dtFrom.DateTime.Date.ToString
-    date2 = dtTo.DateTime.Date.ToString
+    ' US date text in any culture, as the # date literals below are read.
+    date1 = dtFrom.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
+    date2 = dtTo.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
 
     ' Dates render with a midnight time, so this widens the range to cover whole days: 12:00:01 AM
-    ' on the start date up to 11:59:59 PM on the end date. It only takes effect when the date text
-    ' contains exactly "12:00:00 AM".
+    ' on the start date up to 11:59:59 PM on the end date.
     date1 = date1.Replace("12:00:00 AM", "12:00:01 AM")
     date2 = date2.Replace("12:00:00 AM", "11:59:59 PM")
 
@@ -84,7 +84,7 @@ Friend Class frmEmpCheck
       tmpRow = lstEditTimesDT.Rows(idx)
 
       ' Rows with no clock-out keep their raw values and get no total.
-      If tmpRow.Item(3).ToString <> vbNullString Then
+      If tmpRow.Item(4).ToString <> vbNullString Then
         If tmpRow.Item(6).ToString <> vbNullString Then
 
           ' The raw date-time values must reach CalcModule before columns 4 and 6 are overwritten
@@ -117,6 +117,10 @@ Friend Class frmEmpCheck
     ' Hides PlaceHolder and EmpID; these indexes follow the SELECT column order.
     e.Layout.Bands.Item(0).Columns.Item(0).Hidden = True
     e.Layout.Bands.Item(0).Columns.Item(1).Hidden = True
+    ' Date In and Date Out are date columns: the short date text written to them comes back as a
+    ' date at midnight, so they are shown as dates alone.
+    e.Layout.Bands(0).Columns(4).Format = "d"
+    e.Layout.Bands(0).Columns(6).Format = "d"
 
     e.Layout.Bands(0).Columns(4).CellAppearance.TextHAlign = CType(3, HAlign)
     e.Layout.Bands(0).Columns(5).CellAppearance.TextHAlign = CType(3, HAlign)

@@ -22,6 +22,12 @@ Friend Class frmEmployee
         Close()
     End Sub
     Private Sub cmdSaveExit_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSaveExit.Click
+        Dim dRate As Decimal
+        If txtOtherRegRate.Text <> "" AndAlso Not Decimal.TryParse(txtOtherRegRate.Text, dRate) Then
+            MsgBox("You must enter the pay rate as a number IE 12.50.", MsgBoxStyle.Information)
+            txtOtherRegRate.Focus()
+            Exit Sub
+        End If
         Select Case iWhatEmp
             Case 1
                 AddEmpInfo()
@@ -154,13 +160,14 @@ Friend Class frmEmployee
             Sql &= ", [PhoneNumber] = '" & txtEmployeeHome.Text.Replace("'", "''") & "'"
             Sql &= ", [EmailAddr] = '" & txtEmailAddr.Text.Replace("'", "''") & "'"
             Sql &= ", [JobTitle] = '" & txtJobTitle.Text.Replace("'", "''") & "'"
-            Sql += ", [BirthDate] = '" & dtBirthDate.Value & "'"
-            Sql += ", [HireDate] = '" & dtHireDate.Value & "'"
+            Sql += ", [BirthDate] = ?"
+            Sql += ", [HireDate] = ?"
             Sql += ", [RegRate] = " & RegRateSqlValue()
             Sql &= ", [EmpPassword] = '" & txtEmpPassword.Text.Replace("'", "''") & "' "
             Sql &= "WHERE EmpID = " & sEmpID
 
-            lData.UpdateData(Sql)
+            ' The dates go as values, not as text in the culture's order; an empty one is Null.
+            lData.UpdateData(Sql, If(dtBirthDate.Value, DBNull.Value), If(dtHireDate.Value, DBNull.Value))
             iWhatEmp = 0
             MessageBox.Show("Employee Information has been Updated.", "Update Employee Info")
             GlobalForm = Nothing
@@ -220,13 +227,13 @@ Friend Class frmEmployee
             sql &= ", '" & txtEmployeeHome.Text.Replace("'", "''") & "'"
             sql &= ", '" & txtEmailAddr.Text.Replace("'", "''") & "'"
             sql &= ", '" & txtJobTitle.Text.Replace("'", "''") & "'"
-            sql += ", '" & dtBirthDate.Value & "'"
-            sql += ", '" & dtHireDate.Value & "'"
+            sql += ", ?"
+            sql += ", ?"
             sql += ", " & RegRateSqlValue()
             sql &= ", True"
             sql &= ", '" & txtEmpPassword.Text.Replace("'", "''") & "')"
 
-            lData.UpdateData(sql)
+            lData.UpdateData(sql, If(dtBirthDate.Value, DBNull.Value), If(dtHireDate.Value, DBNull.Value))
             iWhatEmp = 0
             MessageBox.Show("Employee Information has been Added.", "Add Employee")
             GlobalForm = Nothing
@@ -250,7 +257,7 @@ Friend Class frmEmployee
 
     Dim bIsAdmin As Boolean = False
     Private Sub chkIsSuper_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkIsSuper.CheckStateChanged
-        If bIsAdmin Then
+        If bIsAdmin AndAlso Not chkIsSuper.Checked Then
             MessageBox.Show("You can't disable the account admin as a supervisor.")
             chkIsSuper.Checked = True
         End If

@@ -121,15 +121,20 @@ Friend Class frmMain
 
             dt = c.FillDataTable(DayDateTime)
 
-            dr = dt.Rows(0)
+            'Already clocked out (e.g. at another terminal)? Then there is no open punch to close.
+            If dt.Rows.Count = 0 Then
+                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " is not Clocked In.")
+            Else
+                dr = dt.Rows(0)
 
-            DayDateTime = "UPDATE tblRenreFen "
-            DayDateTime &= "SET  [ClockOut] = '" & Now.ToString & "' "
-            DayDateTime &= " WHERE PlaceHolder = " & dr(0).ToString
+                DayDateTime = "UPDATE tblRenreFen "
+                DayDateTime &= "SET  [ClockOut] = '" & Now.ToString & "' "
+                DayDateTime &= " WHERE PlaceHolder = " & dr(0).ToString
 
-            c.UpdateData(DayDateTime) 'This runs tht query.
+                c.UpdateData(DayDateTime) 'This runs tht query.
 
-            MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
+                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
+            End If
         End If
 
         cmdClockin.Visible = False

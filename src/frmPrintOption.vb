@@ -57,8 +57,8 @@ Friend Class frmPrintOption
         dtEmployees = csD.FillDataTable(strSql)
         With ucEmployees
             .DataSource = dtEmployees.DefaultView
-            ' This assumes at least one active employee. An empty result has no row 0.
-            .Rows(0).Selected = True
+            ' With no active employee there is no row 0 to select.
+            If .Rows.Count <> 0 Then .Rows(0).Selected = True
         End With
 
         ' The default range is the last seven days up to today.
@@ -162,11 +162,10 @@ Friend Class frmPrintOption
         Dim dateFrom As String
         Dim dateTo As String
 
-        dateFrom = dtFrom.DateTime.Date.ToString
-        dateTo = dtTo.DateTime.Date.ToString
-        ' This relies on Date.ToString producing "12:00:00 AM" for midnight. If the culture
-        ' formats times differently, Replace changes nothing and the range keeps its midnight
-        ' bounds.
+        ' US date text in any culture, as the # date literals below are read, with midnight
+        ' written "12:00:00 AM".
+        dateFrom = dtFrom.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
+        dateTo = dtTo.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
         dateFrom = dateFrom.Replace("12:00:00 AM", "12:00:01 AM")
         ' Pushing the end to 11:59:59 PM makes Between include punches on the whole To day.
         dateTo = dateTo.Replace("12:00:00 AM", "11:59:59 PM")
@@ -202,7 +201,7 @@ Friend Class frmPrintOption
 
         ' Cells(1) must be the hidden EmpID column set up in Load. Val returns 0 for non-numeric
         ' text, which matches no employee and gives an empty report.
-        strSql += "Where tblEmpEmployees.EmpID = " & CLng(Val(ucEmployees.SelectedRow.Cells(1).Text))
+        strSql += "Where tblEmpCompanies.CompanyID = tblEmpEmployees.CompanyID and tblEmpEmployees.EmpID = " & CLng(Val(ucEmployees.SelectedRow.Cells(1).Text))
         ' The range filters on ClockOut, so a shift that starts before From but ends inside the
         ' range is included.
         strSql += " and tblRenreFen.ClockOut Between #" & dateFrom & "# and #" & dateTo & "#"
@@ -287,7 +286,7 @@ Friend Class frmPrintOption
                 ' Day rows are matched on the DateIn text, which ShowReport has already cut down
                 ' to the short date. Punches therefore group by calendar day of clock-in, not by
                 ' the exact time.
-                If (drDays.Item("TransDate") = drData.Item("DateIn")) Then
+                If (drDays.Item("TransDate").ToString = drData.Item("DateIn").ToString) Then
                     If (((drDays.Item("EmpID") = drData.Item("EmpID"))) And ((drDays.Item("TransTypeID") = drData.Item("TransTypeID")))) Then
                         bFound = True
                     End If
@@ -305,7 +304,7 @@ Friend Class frmPrintOption
             For p = 0 To dtReportData.Rows.Count - 1
                 drData = dtReportData.Rows(p)
 
-                If ((drData.Item("DateIn") = drDays.Item("TransDate")) And (drData.Item("EmpID") = drDays.Item("EmpID"))) Then
+                If ((drData.Item("DateIn").ToString = drDays.Item("TransDate").ToString) And (drData.Item("EmpID") = drDays.Item("EmpID"))) Then
                     If drData.Item("TransTypeID") = drDays.Item("TransTypeID") Then
                         ' Each punch adds RHours*60 + RMinutes to its day. Example: 7h30 plus 1h45
                         ' gives 450 + 105 = 555 minutes.

@@ -53,11 +53,11 @@ Friend Class frmPrintOptionMult
         Dim iRow As Integer = 0
         Dim crOld As System.Windows.Forms.Cursor = Me.Cursor
 
-        sFromDate = dtFrom.DateTime.Date.ToString
-        sToDate = dtTo.DateTime.Date.ToString
+        ' US date text in any culture, as the # date literals below are read.
+        sFromDate = dtFrom.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
+        sToDate = dtTo.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
         ' The Between filter below compares against these strings, so moving midnight to 12:00:01
-        ' AM and 11:59:59 PM makes the range cover the whole last day. Replace only matches when
-        ' the culture's date text contains exactly "12:00:00 AM".
+        ' AM and 11:59:59 PM makes the range cover the whole last day.
         sFromDate = sFromDate.Replace("12:00:00 AM", "12:00:01 AM")
         sToDate = sToDate.Replace("12:00:00 AM", "11:59:59 PM")
 
@@ -90,15 +90,14 @@ Friend Class frmPrintOptionMult
         ' used in the Where clause.
         sSQL = sSQL & ", #" & sFromDate & "# as FromDate"
         sSQL = sSQL & ", #" & sToDate & "# as ToDate "
-        ' tblEmpCompanies has no join condition, so each punch appears once per company row, and
-        ' PRounding and OTOption come from that row.
+        ' PRounding and OTOption come from the employee's own company row.
         sSQL = sSQL & "FROM tblEmpCompanies "
         sSQL = sSQL & ", tblEmpEmployees "
         sSQL = sSQL & "INNER JOIN "
         sSQL = sSQL & "tblRenreFen ON tblEmpEmployees.EmpID = tblRenreFen.EmpID "
         ' Punches are chosen by clock-out, so a shift that started before the From date still
         ' counts if it ended inside the range.
-        sSQL = sSQL & "Where tblRenreFen.ClockOut Between #" & sFromDate & "# and #" & sToDate & "#"
+        sSQL = sSQL & "Where tblEmpCompanies.CompanyID = tblEmpEmployees.CompanyID and tblRenreFen.ClockOut Between #" & sFromDate & "# and #" & sToDate & "#"
         sSQL = sSQL & " Order By tblEmpEmployees.Lastname, tblRenreFen.ClockIn "
 
         dtReportData = data.FillDataTable(sSQL)
@@ -143,15 +142,15 @@ Friend Class frmPrintOptionMult
 
         ' The old cursor is restored in the Finally block, also when the report fails.
         Me.Cursor = Cursors.WaitCursor
-        ' FillDays must run first, because FillEmployees calls UpdateTotalHours, which reads the
-        ' dtDays totals.
-        FillDays()
-        FillEmployees()
-        data = Nothing
-
         ' Only ReportException is caught here; any other error goes to the caller after the cursor
         ' is restored.
         Try
+            ' FillDays must run first, because FillEmployees calls UpdateTotalHours, which reads
+            ' the dtDays totals.
+            FillDays()
+            FillEmployees()
+            data = Nothing
+
             rpt.DataSource = dtReportData
             Dim sectionPreviewForm As New frmPreviewReport(rpt.Document, Me)
             sectionPreviewForm.Show()
@@ -270,7 +269,7 @@ Friend Class frmPrintOptionMult
             For iTemp As Integer = 0 To dtDays.Rows.Count - 1
                 drTemp = dtDays.Rows.Item(iTemp)
 
-                If drTemp.Item("TransDate") = drDay.Item("DateIn") Then
+                If drTemp.Item("TransDate").ToString = drDay.Item("DateIn").ToString Then
                     If (drTemp.Item("EmpID") = drDay.Item("EmpID")) And (drTemp.Item("TransTypeID") = drDay.Item("TransTypeID")) Then
                         bHasData = True
                     End If
@@ -290,7 +289,7 @@ Friend Class frmPrintOptionMult
             For iRow As Integer = 0 To dtReportData.Rows.Count - 1
                 drDay = dtReportData.Rows.Item(iRow)
 
-                If (drDay.Item("DateIn") = drTemp.Item("TransDate")) And (drDay.Item("EmpID") = drTemp.Item("EmpID")) Then
+                If (drDay.Item("DateIn").ToString = drTemp.Item("TransDate").ToString) And (drDay.Item("EmpID") = drTemp.Item("EmpID")) Then
                     If drDay.Item("TransTypeID") = drTemp.Item("TransTypeID") Then
                         drTemp.Item("TotalMinutes") = drTemp.Item("TotalMinutes") + (drDay.Item("RHours") * 60) + drDay.Item("RMinutes")
                     End If

@@ -34,10 +34,10 @@ Friend Class frmPrintPayrollSum
         Dim FromDate As String
         Dim ToDate As String
         ' Get all employees/punches between dtFrom and dtTo
-        FromDate = dtFrom.DateTime.Date.ToString
-        ToDate = dtTo.DateTime.Date.ToString
-        ' Both boundaries come from the culture's default date text. The replacements only take
-        ' effect when midnight is written as "12:00:00 AM"; the To date then covers its whole day.
+        ' Both boundaries are US date text in any culture, as the # date literals below are read,
+        ' with midnight written "12:00:00 AM"; the To date then covers its whole day.
+        FromDate = dtFrom.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
+        ToDate = dtTo.DateTime.Date.ToString("M/d/yyyy h:mm:ss tt", CultureInfo.InvariantCulture)
         FromDate = FromDate.Replace("12:00:00 AM", "12:00:01 AM")
         ToDate = ToDate.Replace("12:00:00 AM", "11:59:59 PM")
         strSQL = "SELECT tblEmpEmployees.EmpID "
@@ -75,7 +75,7 @@ Friend Class frmPrintPayrollSum
         strSQL &= "tblRenreFen ON tblEmpEmployees.EmpID = tblRenreFen.EmpID "
         ' Punches are selected by clock-out date, so a shift that starts before the From date but
         ' ends inside the range is included.
-        strSQL &= "Where tblRenreFen.ClockOut Between #" & FromDate & "# and #" & ToDate & "#"
+        strSQL &= "Where tblEmpCompanies.CompanyID = tblEmpEmployees.CompanyID and tblRenreFen.ClockOut Between #" & FromDate & "# and #" & ToDate & "#"
         strSQL &= " Order By tblEmpEmployees.Lastname, tblRenreFen.ClockIn "
 
         dtReportData = cData.FillDataTable(strSQL)
@@ -104,13 +104,13 @@ Friend Class frmPrintPayrollSum
             End If
         Next
         Me.Cursor = Cursors.WaitCursor
-        ' FillDays must run first, because FillEmployees totals hours through UpdateTotalHours,
-        ' which reads dtDays.
-        FillDays()
-        FillEmployees()
-        Me.Cursor = Cursors.WaitCursor
-        cData = Nothing
         Try
+            ' FillDays must run first, because FillEmployees totals hours through UpdateTotalHours,
+            ' which reads dtDays.
+            FillDays()
+            FillEmployees()
+            Me.Cursor = Cursors.WaitCursor
+            cData = Nothing
             rpt.DataSource = dtEmployees
             Dim frmReport As New frmPreviewReport(rpt.Document, Me)
             frmReport.Show()
@@ -130,7 +130,7 @@ Friend Class frmPrintPayrollSum
 
 
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
-        frmPrintOptionMult.GlobalForm = Nothing
+        GlobalForm = Nothing
         Me.Close()
     End Sub
     ''' <summary>
@@ -220,7 +220,7 @@ Friend Class frmPrintPayrollSum
             blnHit = False
             For intDays = 0 To dtDays.Rows.Count - 1
                 drRowDays = dtDays.Rows(intDays)
-                If drRowDays("TransDate") = drRowReportData("DateIn") Then
+                If drRowDays("TransDate").ToString = drRowReportData("DateIn").ToString Then
                     If drRowDays("EmpID") = drRowReportData("EmpID") And drRowDays("TransTypeID") = drRowReportData("TransTypeID") Then
                         blnHit = True
                     End If
@@ -236,7 +236,7 @@ Friend Class frmPrintPayrollSum
             drRowDays = dtDays.Rows(intDays)
             For intReportData = 0 To dtReportData.Rows.Count - 1
                 drRowReportData = dtReportData.Rows(intReportData)
-                If drRowReportData("DateIn") = drRowDays("TransDate") And drRowReportData("EmpID") = drRowDays("EmpID") Then
+                If drRowReportData("DateIn").ToString = drRowDays("TransDate").ToString And drRowReportData("EmpID") = drRowDays("EmpID") Then
                     If drRowReportData("TransTypeID") = drRowDays("TransTypeID") Then
                         drRowDays("TotalMinutes") = drRowDays("TotalMinutes") + (drRowReportData("RHours") * 60) + drRowReportData("RMinutes")
                     End If

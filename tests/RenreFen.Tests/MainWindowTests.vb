@@ -11,20 +11,32 @@ Public Class MainWindowTests
     Private ReadOnly dialogs As New Dialogs
     Private ReadOnly data As csData
     Private ReadOnly main As frmMain
+    Private ReadOnly setupSeen As New List(Of String)
+    Private ReadOnly culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
 
+    ' Account set-up as a user does it: the password fields start empty and masked, a save without a
+    ' password or with a confirmation that differs is refused, then "password" is typed in both.
     Public Sub New()
         FreshDataFile()
         File.Delete(Path.Combine(Application.StartupPath, "RenreFen.dll"))
         data = New csData
         main = Start(Sub()
                          WaitFor(Function() Application.OpenForms.OfType(Of frmCreateAccount).Any)
-                         Application.OpenForms.OfType(Of frmCreateAccount).First.cmdSaveExit.PerformClick()
+                         Dim setup As frmCreateAccount = Application.OpenForms.OfType(Of frmCreateAccount).First
+                         setupSeen.Add(setup.txtAdminPassword.Text & setup.txtAdminPassword.PasswordChar & setup.txtPassconfirm.Text & setup.txtPassconfirm.PasswordChar)
+                         setup.cmdSaveExit.PerformClick()
+                         setup.txtAdminPassword.Text = "password"
+                         setup.cmdSaveExit.PerformClick()
+                         setupSeen.AddRange(dialogs.Messages)
+                         setup.txtPassconfirm.Text = "password"
+                         setup.cmdSaveExit.PerformClick()
                      End Sub)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         dialogs.Dispose()
         main.Hide()
+        Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
     ' Shows a new main window as My.Application does and waits until its header names the company.
@@ -102,6 +114,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub FirstStartSetsUpTheAccountLaterStartsShowTheTrialNotice()
+        Assert.Equal({"##", "Please select a Password.", "The Confirm Password does not match the Admin Password."}, setupSeen)
         Assert.Equal("RenreFen (Company ID:1)", main.npMain.HeaderText)
         Assert.Equal("renrefen", Scalar("SELECT EmailAddr FROM tblEmpEmployees WHERE EmpID = 971"))
         Assert.Equal({"Employee, Joe "}, Names())
@@ -137,6 +150,15 @@ Public Class MainWindowTests
         main.cmdClockOut.PerformClick()
         Assert.StartsWith("Employee 971 was Clock OUT at", dialogs.Messages.Last)
         Assert.Equal("1", Scalar("SELECT Count(*) FROM tblRenreFen WHERE EmpID = 971 AND ClockOut Is Not Null"))
+
+        ' Clocked in, then clocked out at another terminal while this one still offers Clock Out.
+        ClickEmployee("Employee, Joe ")
+        main.cmdClockin.PerformClick()
+        ClickEmployee("Employee, Joe ")
+        data.UpdateData("UPDATE tblRenreFen SET ClockOut = '" & Now.ToString & "' WHERE ClockOut Is Null")
+        main.cmdClockOut.PerformClick()
+        Assert.Equal("Employee 971 is not Clocked In.", dialogs.Messages.Last)
+        Assert.Equal("2", Scalar("SELECT Count(*) FROM tblRenreFen WHERE EmpID = 971 AND ClockOut Is Not Null"))
     End Sub
 
     <Fact>
@@ -176,18 +198,29 @@ Public Class MainWindowTests
         Assert.Equal("De-Activate Administration", main.cmdShowHide.Text)
     End Sub
 
+    ' On a machine that writes dates day first; a pay rate that is no number is asked for again.
     <Fact>
     Public Sub AddsThenEditsAnEmployee()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         ActivateAdmin("renrefen", "password")
         dialogs.Answer(Of frmEmployee)(Sub(f)
                                            f.txtEmployeeFirst.Text = "Ann"
                                            f.txtEmployeeLast.Text = "Baker"
                                            f.txtEmailAddr.Text = "ann"
-                                           f.BeginInvoke(New Action(AddressOf f.cmdSaveExit.PerformClick)) ' its message box needs the next tick
+                                           f.txtEmployeeAddr1.Text = "1 King's Road"
+                                           f.dtBirthDate.Value = #3/4/1990#
+                                           f.txtOtherRegRate.Text = "twelve"
+                                           f.BeginInvoke(Sub()
+                                                             f.cmdSaveExit.PerformClick()
+                                                             f.txtOtherRegRate.Text = "12"
+                                                             f.cmdSaveExit.PerformClick()
+                                                         End Sub) ' its message box needs the next tick
                                        End Sub)
         ClickItem("Add Employee")
-        Assert.Equal("Employee Information has been Added.", dialogs.Messages.Last)
+        Assert.Equal({"You must enter the pay rate as a number IE 12.50.", "Employee Information has been Added."}, dialogs.Messages.Skip(dialogs.Messages.Count - 2))
         Assert.Contains("Baker, Ann", Names())
+        Dim dr As DataRow = data.FillDataTable("SELECT Addr1, BirthDate, HireDate, RegRate FROM tblEmpEmployees WHERE Lastname = 'Baker'").Rows(0)
+        Assert.Equal({"1 King's Road", #3/4/1990#, Today, 12D}, dr.ItemArray)
 
         Dim sFirst As String = ""
         dialogs.Answer(Of frmEmployee)(Sub(f)
@@ -201,6 +234,7 @@ Public Class MainWindowTests
         Assert.Equal("Employee Information has been Updated.", dialogs.Messages.Last)
         Assert.Equal({"Barker, Ann", "Employee, Joe "}, Names())
         Assert.Equal("ann", Scalar("SELECT EmailAddr FROM tblEmpEmployees WHERE Lastname = 'Barker'"))
+        Assert.Equal(#3/4/1990#, data.FillDataTable("SELECT BirthDate FROM tblEmpEmployees WHERE Lastname = 'Barker'").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -294,13 +328,15 @@ Public Class MainWindowTests
                                       f.txtSSN.Text = "renrefen"
                                       f.cmdOK.PerformClick()
                                   End Sub)
-        Dim sTotal As String = ""
+        Dim sTotal As String = "", sShown As String = ""
         dialogs.Answer(Of frmEmpCheck)(Sub(f)
                                            sTotal = String.Join(";", f.lstEditTimes.Rows.Select(Function(r) r.Cells(8).Text))
+                                           sShown = String.Join(" ", f.lstEditTimes.Rows(0).Cells.Skip(4).Take(4).Select(Function(c) c.Text))
                                            f.cmdCancel.PerformClick()
                                        End Sub)
         main.cmdCheckHrs.PerformClick()
         Assert.Equal("0D 2H 30M", sTotal)
+        Assert.Equal(Today.ToString("d") & " 8:00:00 AM " & Today.ToString("d") & " 10:30:00 AM", sShown)
         Assert.Equal("", main.sSSN)
     End Sub
 

@@ -7,4 +7,15 @@ Public Module ProgramFolder
         File.Copy(Path.Combine(Application.StartupPath, "renrefen.seed.mdb"), Path.Combine(Application.StartupPath, "renrefen.mdb"), True)
     End Sub
 
+    ' Runs a step as on a machine whose culture is the one named.
+    Public Sub InCulture(ByVal sName As String, ByVal action As Action)
+        Dim old As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(sName)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = old
+        End Try
+    End Sub
+
 End Module

@@ -47,12 +47,21 @@ Public Class PunchListTests
         Punch(971, #12/12/2026 8:00:00 AM#, #12/12/2026 4:00:00 PM#)
         Punch(972, #12/9/2026 8:00:00 AM#, #12/9/2026 4:00:00 PM#)
         Dim listed As Func(Of frmEditTimes, String()) = Function(f) f.lstEditTimes.Rows.Select(Function(r) r.Cells(2).Text & " " & r.Cells(3).Text).ToArray()
-        Dim before As String() = Nothing, after As String() = Nothing
+        Dim before As String() = Nothing, after As String() = Nothing, iDayFirst As Integer = 0, sEdited As String = ""
         dialogs.MessageAnswer = DialogResult.Yes
+        dialogs.Answer(Of frmEditPunch)(Sub(f)
+                                            sEdited = f.dtFrom.DateTime.ToShortDateString
+                                            f.cmdCancel.PerformClick()
+                                        End Sub)
         dialogs.Answer(Of frmEditTimes)(Sub(f)
                                             f.dtFrom.Value = #12/7/2026#
-                                            f.dtTo.Value = #12/11/2026#
+                                            f.dtTo.Value = #12/10/2026#
                                             f.ucEmployees.Rows.First(Function(r) r.Cells(0).Text = "Boss, Ann").Selected = True
+                                            InCulture("en-GB", Sub()
+                                                                   f.cmdRefreshList.PerformClick()
+                                                                   iDayFirst = f.lstEditTimes.Rows.Count
+                                                               End Sub)
+                                            f.dtTo.Value = #12/11/2026#
                                             f.cmdRefreshList.PerformClick()
                                             before = listed(f)
                                             ' The user clicks the second punch, then Delete Punch; its message boxes are
@@ -62,12 +71,15 @@ Public Class PunchListTests
                                             f.BeginInvoke(Sub()
                                                               f.cmdDelete.PerformClick()
                                                               after = listed(f)
+                                                              f.cmdEdit.PerformClick()
                                                               f.cmdCancel.PerformClick()
                                                           End Sub)
                                         End Sub)
         frmEditTimes.GlobalForm.ShowDialog()
+        Assert.Equal(2, iDayFirst)
         Assert.Equal({"Boss, Ann 12/8/2026", "Boss, Ann 12/10/2026"}, before)
         Assert.Equal({"Boss, Ann 12/8/2026"}, after)
+        Assert.Equal("12/8/2026", sEdited)
         Assert.Equal({"Are you sure that you want to delete the selected record?", "Transaction was succefully Deleted"}, dialogs.Messages)
         Assert.Equal(3, data.FillDataTable("SELECT PlaceHolder FROM tblRenreFen").Rows.Count)
         dialogs.Messages.Clear()
