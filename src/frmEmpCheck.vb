@@ -122,11 +122,11 @@ Friend Class frmEmpCheck
     e.Layout.Bands(0).Columns(4).Format = "d"
     e.Layout.Bands(0).Columns(6).Format = "d"
 
-    e.Layout.Bands(0).Columns(4).CellAppearance.TextHAlign = CType(3, HAlign)
-    e.Layout.Bands(0).Columns(5).CellAppearance.TextHAlign = CType(3, HAlign)
-    e.Layout.Bands(0).Columns(6).CellAppearance.TextHAlign = CType(3, HAlign)
-    e.Layout.Bands(0).Columns(7).CellAppearance.TextHAlign = CType(3, HAlign)
-    e.Layout.Bands(0).Columns(8).CellAppearance.TextHAlign = CType(3, HAlign)
+    e.Layout.Bands(0).Columns(4).CellAppearance.TextHAlign = HAlign.Right
+    e.Layout.Bands(0).Columns(5).CellAppearance.TextHAlign = HAlign.Right
+    e.Layout.Bands(0).Columns(6).CellAppearance.TextHAlign = HAlign.Right
+    e.Layout.Bands(0).Columns(7).CellAppearance.TextHAlign = HAlign.Right
+    e.Layout.Bands(0).Columns(8).CellAppearance.TextHAlign = HAlign.Right
 
     e.Layout.AutoFitColumns = True
 
