@@ -171,7 +171,7 @@ Public Class csCalcTime
 
       If dr(0).ToString = RoundID Then
         If dr(1).ToString = Minute Then
-          iVariance = CInt(dr(2).ToString)
+          iVariance = CInt(dr(2))
         End If
       End If
     Next

@@ -125,15 +125,15 @@ Public Class csCompany
   End Function
   Public Function UpdateCompany(ByVal sData As String, ByVal ParamArray aValues() As Object) As Boolean
     Dim conData As New csData
-    Return conData.UpdateData(sData.ToString, aValues)
+    Return conData.UpdateData(sData, aValues)
   End Function
   Public Function ActivateAdministration(ByVal lCompID As Long, ByVal sUserName As String, ByVal sPassword As String) As Boolean
     Dim conData As New csData
     Dim dtChk As New DataTable("Administration")
     Dim drChk As DataRow = Nothing
     dtChk = conData.FillDataTable("SELECT Count(EmpID) " & vbTab & "FROM tblEmpEmployees " & vbTab & "Where" & vbTab & "[IsSup] = True " & vbTab & vbTab & vbTab & _
-                                  "and [EmailAddr] = '" & sUserName.ToString.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & _
-                                  "and [EmpPassword] =  '" & sPassword.ToString.Replace("'", "''") & "'")
+                                  "and [EmailAddr] = '" & sUserName.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & _
+                                  "and [EmpPassword] =  '" & sPassword.Replace("'", "''") & "'")
     If dtChk Is Nothing Then Return False
     drChk = dtChk.Rows(0)
     If drChk(0).ToString <> "0" Then

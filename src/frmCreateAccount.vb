@@ -59,7 +59,7 @@ Public Class frmCreateAccount
         If optUserModifyNo.Checked = True Then strSQL += ", UserModify = 0"
 
         'WORK WEEK BEGINS
-        strSQL += ", WkBeginDay = '" & Replace(Me.cboBeginDay.Text.ToString, "'", "''") & "'"
+        strSQL += ", WkBeginDay = '" & Replace(Me.cboBeginDay.Text, "'", "''") & "'"
         strSQL += ", WkBeginTime = #" & Me.cboBeginHour.SelectedRow.Cells(0).Text _
                                       & ":" & Me.cboBeginMinute.SelectedRow.Cells(0).Text _
                                       & " " & Me.cboBeginAMPM.SelectedRow.Cells(0).Text & "# "

@@ -94,7 +94,7 @@ Friend Class frmEditPunch
         sSQL = sSQL & "ClockOut, TransTypeID) Values ('"
         ' Cells(1) is the hidden EmpID column, so this needs a selected row. Doubling apostrophes
         ' keeps a quote in the ID from ending the SQL string early.
-        sSQL = sSQL & Replace(CStr(ucEmployees.SelectedRow.Cells(1).Text), "'", "''") & "', "
+        sSQL = sSQL & Replace(ucEmployees.SelectedRow.Cells(1).Text, "'", "''") & "', "
         sSQL = sSQL & "'" & sDateIn & " " & sTimeIn & "', "
         sSQL = sSQL & "'" & sDateOut & " " & sTimeOut & "', "
         sSQL = sSQL & " 1)"

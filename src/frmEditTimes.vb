@@ -38,7 +38,7 @@ Friend Class frmEditTimes
 	Private Sub cmdEdit_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdEdit.Click
 
 		If lstEditTimes.Rows.Count <> 0 Then
-			lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text.ToString
+			lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text
 			frmEditPunch.GlobalForm.sEmpEditPunch = lstEditTimes.Selected.Rows(0).Cells(1).Value
 			frmEditPunch.GlobalForm.ShowDialog()
 		Else
@@ -60,7 +60,7 @@ Friend Class frmEditTimes
 
 	Private Sub lstEditTimes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstEditTimes.Click
 		If lstEditTimes.Rows.Count <> 0 Then
-			lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text.ToString
+			lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text
 		End If
 	End Sub
 
@@ -107,8 +107,8 @@ Friend Class frmEditTimes
 		strSQL = strSQL & "	and "
 		' "0" is the "All Employees" row, which shows only active staff. A chosen employee is
 		' listed whether or not they are active.
-		If ucEmployees.SelectedRow.Cells(1).Text.ToString <> "0" Then
-			strSQL = strSQL & "	tblRenreFen.EmpID = " & ucEmployees.SelectedRow.Cells(1).Text.ToString()
+		If ucEmployees.SelectedRow.Cells(1).Text <> "0" Then
+			strSQL = strSQL & "	tblRenreFen.EmpID = " & ucEmployees.SelectedRow.Cells(1).Text
 		Else
 			strSQL = strSQL & "	tblEmpEmployees.Active = True "
 		End If
@@ -143,7 +143,7 @@ Friend Class frmEditTimes
 		If lPlaceHolder = 0 Then
 			If lstEditTimes.Rows.Count <> 0 Then
 				Me.lstEditTimes.Rows(0).Selected = True
-				lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text.ToString
+				lPlaceHolder = lstEditTimes.Selected.Rows(0).Cells(0).Text
 			Else
 				lPlaceHolder = 0
 			End If
@@ -151,7 +151,7 @@ Friend Class frmEditTimes
 			' After a refill, this reselects the row whose PlaceHolder was selected before, so the
 			' user's place survives a refresh.
 			While lCounter <> lstEditTimes.Rows.Count
-				If lstEditTimes.Rows(lCounter).Cells(0).Text.ToString = lPlaceHolder Then
+				If lstEditTimes.Rows(lCounter).Cells(0).Text = lPlaceHolder Then
 					Me.lstEditTimes.Rows(lCounter).Selected = True
 					Exit Sub
 				End If

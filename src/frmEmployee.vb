@@ -110,8 +110,8 @@ Friend Class frmEmployee
         If Not lrow("EmployeeNumber").ToString = vbNullString Then txtEmployeeNumber.Text = lrow("EmployeeNumber").ToString
         If Not lrow("JobTitle").ToString = vbNullString Then txtJobTitle.Text = lrow("JobTitle").ToString
         If Not lrow("EmailAddr").ToString = vbNullString Then txtEmailAddr.Text = lrow("EmailAddr").ToString
-        If Not lrow("BirthDate").ToString = vbNullString Then dtBirthDate.Value = CDate(lrow("BirthDate").ToString)
-        If Not lrow("HireDate").ToString = vbNullString Then dtHireDate.Value = CDate(lrow("HireDate").ToString)
+        If Not lrow("BirthDate").ToString = vbNullString Then dtBirthDate.Value = CDate(lrow("BirthDate"))
+        If Not lrow("HireDate").ToString = vbNullString Then dtHireDate.Value = CDate(lrow("HireDate"))
         If Not IsDBNull(lrow("EmpPassword")) Then txtEmpPassword.Text = lrow("EmpPassword").ToString
 
         If Not lrow("RegRate").ToString = vbNullString Then txtOtherRegRate.Text = lrow("RegRate").ToString
@@ -127,8 +127,8 @@ Friend Class frmEmployee
             Next
         End If
 
-        If CBool(lrow("ISSup").ToString) Then chkIsSuper.Checked = True
-        If CBool(lrow("IsPrimaryContact").ToString) Then bIsAdmin = True
+        If CBool(lrow("ISSup")) Then chkIsSuper.Checked = True
+        If CBool(lrow("IsPrimaryContact")) Then bIsAdmin = True
 
     End Sub
     Private Sub UpdateEmpInfo()
@@ -211,7 +211,7 @@ Friend Class frmEmployee
             sql &= "   ,[EmpPassword]) "
             sql &= "VALUES"
             sql &= "   ("
-            sql &= frmMain.GlobalForm.CompanyID.ToString.ToString
+            sql &= frmMain.GlobalForm.CompanyID.ToString
             sql &= ", '" & txtEmployeeNumber.Text.Replace("'", "''") & "'"
             sql &= ", " & cboSupervisor.SelectedRow.Cells(1).Text
             sql += ", " & IIf(chkIsSuper.Checked, 1, 0)

@@ -72,22 +72,22 @@ Friend Class frmMain
         Dim DayDateTime As String = ""
 
         'Are they trying to Clock them in without selecting an employee first?
-        If npMain.FooterText.ToString = "Waiting ........." Then
+        If npMain.FooterText = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) Then
+        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text) Then
             MessageBox.Show("You must first select an Employee to clock them in.")
 
         'Is the password is correct?
-        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) = True Then
+        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text) = True Then
             DayDateTime = "INSERT INTO [tblRenreFen] "
             DayDateTime &= "([EmpID], [Clockin] ,[TransTypeID]) "
-            DayDateTime &= "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & ", '" & Now.ToString & "',0 )"
+            DayDateTime &= "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text & ", '" & Now.ToString & "',0 )"
 
             c.UpdateData(DayDateTime) 'This runs tht query.
-            MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " was Clock In at " & TimeOfDay & " on " & Today & ".")
+            MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text & " was Clock In at " & TimeOfDay & " on " & Today & ".")
         End If
 
         cmdClockin.Visible = False
@@ -101,29 +101,29 @@ Friend Class frmMain
         Dim dr As DataRow
         Dim DayDateTime As String = ""
 
-        If npMain.FooterText.ToString = "Waiting ........." Then
+        If npMain.FooterText = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
 
         'Is the password is correct?
-        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) = True Then
+        ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text) = True Then
             'Now we need to find what the PlaceHolder number is for the last entry of punched in time
             Dim dt As New DataTable("Employee")
 
             DayDateTime = "SELECT PlaceHolder " & _
             "FROM tblRenreFen " & _
-            "WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & _
+            "WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text & _
             ") AND ((ClockOut) Is Null))"
 
             dt = c.FillDataTable(DayDateTime)
 
             'Already clocked out (e.g. at another terminal)? Then there is no open punch to close.
             If dt.Rows.Count = 0 Then
-                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " is not Clocked In.")
+                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text & " is not Clocked In.")
             Else
                 dr = dt.Rows(0)
 
@@ -133,7 +133,7 @@ Friend Class frmMain
 
                 c.UpdateData(DayDateTime) 'This runs tht query.
 
-                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
+                MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
             End If
         End If
 
@@ -181,11 +181,11 @@ Friend Class frmMain
         Dim sCompany As String = c.GetCompanyName(Me.CompanyID)
         SetHeaderInfo = True
         If sCompany = "NOT" Then
-            Kill(Application.StartupPath.ToString & "\RenreFen.dll")
+            Kill(Application.StartupPath & "\RenreFen.dll")
             SetHeaderInfo = False
         Else
             CompanyID = g.GetCompanyID
-            npMain.HeaderText = sCompany.ToString & " (Company ID:" & CompanyID.ToString & ")"
+            npMain.HeaderText = sCompany & " (Company ID:" & CompanyID.ToString & ")"
             LoadStartInfo()
         End If
 
@@ -265,11 +265,11 @@ Friend Class frmMain
 
     Private Sub lstEmployees_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstEmployees.DoubleClick
         If AdminMode = True Then
-            If npMain.FooterText.ToString = "Waiting ........." Then
+            If npMain.FooterText = "Waiting ........." Then
                 MessageBox.Show("Please click on an employee first.")
                 Exit Sub
             End If
-            frmEmployee.GlobalForm.sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+            frmEmployee.GlobalForm.sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
             frmEmployee.GlobalForm.iWhatEmp = 2
             frmEmployee.GlobalForm.ShowDialog()
         End If
@@ -382,11 +382,11 @@ Friend Class frmMain
             frmReActivateEmployee.GlobalForm.ShowDialog()
 
         ElseIf Key = "12" Then
-            If npMain.FooterText.ToString = "Waiting ........." Then
+            If npMain.FooterText = "Waiting ........." Then
                 MessageBox.Show("Please click on an employee first.")
                 Exit Sub
             End If
-            frmEmployee.GlobalForm.sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+            frmEmployee.GlobalForm.sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
             frmEmployee.GlobalForm.iWhatEmp = 2
             frmEmployee.GlobalForm.ShowDialog()
             FillIt()
@@ -461,9 +461,9 @@ Friend Class frmMain
         sCommand = " UPDATE [tblEmpEmployees]"
         sCommand &= vbTab & "SET [Active] = False"
 
-        sCommand &= " WHERE EmpID = " & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+        sCommand &= " WHERE EmpID = " & lstEmployees.Selected.Rows(0).Cells(0).Text
 
-        sQuestion = "Are you sure that you want to De-Activate " & lstEmployees.Selected.Rows(0).Cells(1).Text.ToString & " from the system?"
+        sQuestion = "Are you sure that you want to De-Activate " & lstEmployees.Selected.Rows(0).Cells(1).Text & " from the system?"
 
         Response = MessageBox.Show(sQuestion, "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes
 
@@ -481,14 +481,14 @@ Friend Class frmMain
 
         If sEmpID = "" Then
             lstEmployees.Rows(0).Selected = True
-            sEmpID = lstEmployees.Rows(0).Cells(0).Text.ToString
+            sEmpID = lstEmployees.Rows(0).Cells(0).Text
             GetPerson()
             Exit Sub
         End If
 
 
         Do Until x = lstEmployees.Rows.Count
-            If lstEmployees.Rows(x).Cells(0).Text.ToString = sEmpID Then
+            If lstEmployees.Rows(x).Cells(0).Text = sEmpID Then
                 lstEmployees.Rows(x).Selected = True
                 Exit Sub
             End If
@@ -502,7 +502,7 @@ Friend Class frmMain
         Dim dtTime As New DataTable("Employee")
 
         Dim sCommand As String
-        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 
         sCommand = "SELECT ClockIn, ClockOut " & _
             "FROM tblRenreFen " & _
@@ -511,7 +511,7 @@ Friend Class frmMain
 
         dtTime = c.FillDataTable(sCommand)
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
@@ -675,13 +675,13 @@ Friend Class frmMain
         Dim c As New csCompany()
         Dim lngID As Long = g.GetCompanyID()
 
-        If lngID.ToString = "0" Then
+        If lngID = 0 Then
             frmMain.GlobalForm.isNew = True
             Me.Hide()
             frmCreateAccount.Show()
 
         Else
-            Me.CompanyID = CLng(g.GetCompanyID.ToString)
+            Me.CompanyID = g.GetCompanyID
             g.CheckLicense()
 
             If g.IsDemo = True Then

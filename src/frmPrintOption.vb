@@ -98,10 +98,10 @@ Friend Class frmPrintOption
                     ' Indexes 2 to 5, 10 and 11 follow the column order in ReturnSelect (DateIn,
                     ' TimeIn, DateOut, TimeOut, RHours, RMinutes). Reordering that SELECT breaks
                     ' these writes.
-                    NewDataRow.Item(3) = Format(Convert.ToDateTime(csTime.DateIn).TimeOfDay.ToString, "Short Time")
-                    NewDataRow.Item(2) = Format(Convert.ToDateTime(csTime.DateIn).Date.ToString, "Short Date")
-                    NewDataRow.Item(5) = Format(Convert.ToDateTime(csTime.DateOut).TimeOfDay.ToString, "Short Time")
-                    NewDataRow.Item(4) = Format(Convert.ToDateTime(csTime.DateOut).Date.ToString, "Short Date")
+                    NewDataRow.Item(3) = Format(csTime.DateIn.TimeOfDay.ToString, "Short Time")
+                    NewDataRow.Item(2) = Format(csTime.DateIn.Date.ToString, "Short Date")
+                    NewDataRow.Item(5) = Format(csTime.DateOut.TimeOfDay.ToString, "Short Time")
+                    NewDataRow.Item(4) = Format(csTime.DateOut.Date.ToString, "Short Date")
                     ' New are: Hours and Minutes of Workday, 
                     ' Regular, 1.5 OT hours and 2.0OT hours, 
                     ' Times, uses Format in report based on UserOptions

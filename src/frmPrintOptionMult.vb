@@ -115,14 +115,14 @@ Friend Class frmPrintOptionMult
                     objCT.DateOut = drCurRow.Item(4)
                     objCT.CalcAll()
 
-                    drCurRow(3) = Format(Convert.ToDateTime(objCT.DateIn).TimeOfDay.ToString, "Short Time")
+                    drCurRow(3) = Format(objCT.DateIn.TimeOfDay.ToString, "Short Time")
                     ' DateIn becomes the date alone. FillDays groups on this column, so all
                     ' punches that clock in on one calendar day add into one total. Skipped rows
                     ' keep the full timestamp.
-                    drCurRow(2) = Format(Convert.ToDateTime(objCT.DateIn).Date.ToString, "Short Date")
+                    drCurRow(2) = Format(objCT.DateIn.Date.ToString, "Short Date")
 
-                    drCurRow(5) = Format(Convert.ToDateTime(objCT.DateOut).TimeOfDay.ToString, "Short Time")
-                    drCurRow(4) = Format(Convert.ToDateTime(objCT.DateOut).Date.ToString, "Short Date")
+                    drCurRow(5) = Format(objCT.DateOut.TimeOfDay.ToString, "Short Time")
+                    drCurRow(4) = Format(objCT.DateOut.Date.ToString, "Short Date")
 
                     ' FillDays turns these into minutes as RHours * 60 + RMinutes, e.g. 7 h 45 m
                     ' gives 465.

@@ -90,12 +90,12 @@ Friend Class frmPrintPayrollSum
                     objCalcTime.DateIn = drCurRow.Item(2)
                     objCalcTime.DateOut = drCurRow.Item(4)
                     objCalcTime.CalcAll()
-                    drCurRow.Item(3) = Format(Convert.ToDateTime(objCalcTime.DateIn).TimeOfDay.ToString, "Short Time")
+                    drCurRow.Item(3) = Format(objCalcTime.DateIn.TimeOfDay.ToString, "Short Time")
                     ' DateIn becomes a short-date string here. FillDays groups on this text, so
                     ' each punch counts toward the day it was clocked in.
-                    drCurRow.Item(2) = Format(Convert.ToDateTime(objCalcTime.DateIn).Date.ToString, "Short Date")
-                    drCurRow.Item(5) = Format(Convert.ToDateTime(objCalcTime.DateOut).TimeOfDay.ToString, "Short Time")
-                    drCurRow.Item(4) = Format(Convert.ToDateTime(objCalcTime.DateOut).Date.ToString, "Short Date")
+                    drCurRow.Item(2) = Format(objCalcTime.DateIn.Date.ToString, "Short Date")
+                    drCurRow.Item(5) = Format(objCalcTime.DateOut.TimeOfDay.ToString, "Short Time")
+                    drCurRow.Item(4) = Format(objCalcTime.DateOut.Date.ToString, "Short Date")
                     drCurRow.Item(10) = objCalcTime.THours().ToString
                     drCurRow.Item(11) = objCalcTime.TMinutes().ToString
                     drCurRow.Item("Rounding") = objCalcTime.ReturnRoundingDesc(drCurRow("PRounding"))
