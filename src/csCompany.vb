@@ -150,9 +150,7 @@ Public Class csCompany
     dtCN = conData.FillDataTable("Select CompanyName From tblEmpCompanies ")
     Try
       drCN = dtCN.Rows(0)
-      Dim sCN As String = ""
-      sCN = drCN(0).ToString
-      Return sCN
+      Return drCN(0).ToString
     Catch
       Err.Clear()
       Return "NOT"
@@ -160,9 +158,6 @@ Public Class csCompany
 
   End Function
   Public Function GetStatus(ByVal lCompID As Long) As Integer
-    Dim conReg As New csRegistration
-    Dim dtR As New DataTable("Administration")
-    Dim drR As DataRow = Nothing
     Return 0
   End Function
 #End Region

@@ -139,7 +139,7 @@ Public Class frmCreateAccount
 
             Response = UCase(GetSource(URIdata))
 
-            Me.GlobalForm = Nothing
+            GlobalForm = Nothing
             frmActivate.GlobalForm = Nothing
             frmActivate.Close()
 

@@ -41,7 +41,6 @@ Friend Class frmEmployee
         sEmpID = ""
     End Sub
     Private Sub frmEmployee_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim lCompany As New csCompany
         Dim lData As New csData
         Dim lSupervisors As New DataTable("Supervisors")
 
@@ -177,7 +176,6 @@ Friend Class frmEmployee
 
     Private Sub AddEmpInfo()
         Dim lData As New csData
-        Dim lEmpCheck As New DataTable("EmpCheck")
         Dim sql As String = ""
 
         If txtEmployeeFirst.Text = "" Then

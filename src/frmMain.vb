@@ -244,10 +244,7 @@ Friend Class frmMain
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         frmOptions.Close()
-        eventArgs.Cancel = Cancel
 
         NotifyIcon1.Visible = False
         NotifyIcon1.Dispose()
@@ -284,10 +281,8 @@ Friend Class frmMain
     End Sub
 		
 	Private Sub txtSSN_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
 
-        If KeyCode = System.Windows.Forms.Keys.Return Then
+        If eventArgs.KeyCode = System.Windows.Forms.Keys.Return Then
             Dim c As New csData
             Dim drTime As DataRow
             Dim sSql As String = ""
@@ -672,7 +667,6 @@ Friend Class frmMain
 
     Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Dim g As New csRegistration
-        Dim c As New csCompany()
         Dim lngID As Long = g.GetCompanyID()
 
         If lngID = 0 Then

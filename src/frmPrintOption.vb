@@ -44,7 +44,6 @@ Friend Class frmPrintOption
         Dim csD As New csData
         Dim dtEmployees As New DataTable("Employees")
 
-        Dim iCount As Integer = 0
         Dim strSql As String
 
         'this first TWO lines of SQL are stored in that order and displayed in the GRID as is.....The FIRST TWO columns are EmpName and ID respectively
@@ -254,7 +253,6 @@ Friend Class frmPrintOption
         Dim bFound As Boolean
         Dim drData As DataRow
         Dim drDays As DataRow
-        Dim SumMinutes As Double = 0
 
         dtDays = New DataTable("Days")
         'Total number Columns 4:
@@ -319,8 +317,7 @@ Friend Class frmPrintOption
 
     Private Sub UpdateTotalHours(ByVal lEmpID As Long)
         Dim drReportData As DataRow = Nothing
-        Dim drDayData As DataRow = Nothing
-        Dim i As Integer = 0, z As Integer = 0
+        Dim i As Integer = 0
         Dim RegHours As Double = 0
         Dim OneFiveOTHours As Double = 0
         Dim TwoOTHours As Double = 0

@@ -199,7 +199,6 @@ Friend Class frmPrintOptionMult
     ''' then writes that employee's totals.
     ''' </summary>
     Private Sub FillEmployees()
-        Dim lEmpID As Long
         Dim drDay As DataRow
         Dim drEmployee As DataRow
         Dim iRow As Integer
@@ -253,7 +252,6 @@ Friend Class frmPrintOptionMult
         Dim drTemp As DataRow
         Dim bHasData As Boolean
 
-        Dim dTotalMinutes As Double = 0
         dtDays = New DataTable("Days")
 
         dtDays.Columns.Add("TransDate")
@@ -304,8 +302,6 @@ Friend Class frmPrintOptionMult
     ''' Hrs".
     ''' </summary>
     Private Sub UpdateTotalHours(ByVal lEmpID As Long)
-        Dim iTemp As Integer = 0
-        Dim dTotalMinutes As Double = 0
         Dim drTemp As DataRow = Nothing
         Dim iRow As Integer = 0
         Dim dRegMinutes As Double = 0

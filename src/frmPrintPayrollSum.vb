@@ -140,7 +140,6 @@ Friend Class frmPrintPayrollSum
     ''' </summary>
     Private Sub FillEmployees()
         Dim drRowEmps As DataRow
-        Dim drRowNew As DataRow
         Dim drRowReportData As DataRow
         Dim blnHit As Boolean
         Dim intEmps As Integer
@@ -172,8 +171,8 @@ Friend Class frmPrintPayrollSum
                     blnHit = True
                 End If
             Next
-            If blnHit = Not True Then
-                drRowNew = dtEmployees.Rows.Add(New Object() {drRowReportData("EmpID"), _
+            If blnHit = False Then
+                dtEmployees.Rows.Add(New Object() {drRowReportData("EmpID"), _
                                                 drRowReportData("Employee"), _
                                                 "", _
                                                 "", _
@@ -205,7 +204,6 @@ Friend Class frmPrintPayrollSum
         Dim drRowReportData As DataRow
         Dim intDays As Integer
         Dim intReportData As Integer
-        Dim dTotal As Double = 0
         Dim blnHit As Boolean
         ' Create Table
         dtDays = New DataTable("Days")
@@ -226,8 +224,8 @@ Friend Class frmPrintPayrollSum
                     End If
                 End If
             Next
-            If blnHit = Not True Then
-                drRowDays = dtDays.Rows.Add(New Object() {drRowReportData("DateIn"), 0, drRowReportData("EmpID"), drRowReportData("TransTypeID")})
+            If blnHit = False Then
+                dtDays.Rows.Add(New Object() {drRowReportData("DateIn"), 0, drRowReportData("EmpID"), drRowReportData("TransTypeID")})
             End If
         Next
 
@@ -251,7 +249,6 @@ Friend Class frmPrintPayrollSum
     ''' example, 495 minutes shows as 8.25.
     ''' </summary>
     Private Sub UpdateTotalHours(ByVal lEmpID As Long, ByVal dRow As DataRow)
-        Dim dHoursWorked As Integer = 0
         Dim dReg As Double = 0
         Dim d15OT As Double = 0
         Dim d20OT As Double = 0
@@ -259,7 +256,6 @@ Friend Class frmPrintPayrollSum
         Dim dSick As Double = 0
         Dim dVac As Double = 0
         Dim dNon As Double = 0
-        dReg = 0 : d15OT = 0 : d20OT = 0 : dSick = 0 : dPTO = 0 : dVac = 0 : dNon = 0
         dReg = ReturnRegHours(lEmpID)
         d15OT = Return15Hours(lEmpID)
         d20OT = Return20Hours(lEmpID)
