@@ -139,7 +139,7 @@ Friend Class frmPrintOption
         End Try
     End Sub
 
-    Private Sub cmdAddPunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPunch.Click
+    Private Sub cmdRunReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRunReport.Click
         ShowReport(New rptPayrollSingleEmp)
 
     End Sub

@@ -39,7 +39,7 @@ Partial Class frmPrintOptionMult
         Me.lblDates_1 = New System.Windows.Forms.Label()
         Me.lblDates_0 = New System.Windows.Forms.Label()
         Me.dtTo = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor()
-        Me.cmdAddPunch = New Infragistics.Win.Misc.UltraButton()
+        Me.cmdRunReport = New Infragistics.Win.Misc.UltraButton()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.npEditTime = New PureComponents.NicePanel.NicePanel()
         Me.Panel2 = New System.Windows.Forms.Panel()
@@ -112,20 +112,20 @@ Partial Class frmPrintOptionMult
         Me.dtTo.SpinButtonDisplayStyle = Infragistics.Win.ButtonDisplayStyle.OnMouseEnter
         Me.dtTo.TabIndex = 71
         '
-        'cmdAddPunch
+        'cmdRunReport
         '
-        Me.cmdAddPunch.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.cmdRunReport.Anchor = System.Windows.Forms.AnchorStyles.Right
         Appearance3.Image = CType(resources.GetObject("Appearance3.Image"), Object)
-        Me.cmdAddPunch.Appearance = Appearance3
-        Me.cmdAddPunch.BackColor = System.Drawing.Color.Silver
-        Me.cmdAddPunch.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Office2003Button
-        Me.cmdAddPunch.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdAddPunch.ImageSize = New System.Drawing.Size(32, 32)
-        Me.cmdAddPunch.Location = New System.Drawing.Point(12, 60)
-        Me.cmdAddPunch.Name = "cmdAddPunch"
-        Me.cmdAddPunch.Size = New System.Drawing.Size(140, 49)
-        Me.cmdAddPunch.TabIndex = 73
-        Me.cmdAddPunch.Text = "Run Report"
+        Me.cmdRunReport.Appearance = Appearance3
+        Me.cmdRunReport.BackColor = System.Drawing.Color.Silver
+        Me.cmdRunReport.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Office2003Button
+        Me.cmdRunReport.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdRunReport.ImageSize = New System.Drawing.Size(32, 32)
+        Me.cmdRunReport.Location = New System.Drawing.Point(12, 60)
+        Me.cmdRunReport.Name = "cmdRunReport"
+        Me.cmdRunReport.Size = New System.Drawing.Size(140, 49)
+        Me.cmdRunReport.TabIndex = 73
+        Me.cmdRunReport.Text = "Run Report"
         '
         'npEditTime
         '
@@ -197,7 +197,7 @@ Partial Class frmPrintOptionMult
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.cmdAddPunch)
+        Me.Panel2.Controls.Add(Me.cmdRunReport)
         Me.Panel2.Controls.Add(Me.cmdCancel)
         Me.Panel2.Controls.Add(Me.dtTo)
         Me.Panel2.Controls.Add(Me.dtFrom)
@@ -255,7 +255,7 @@ Partial Class frmPrintOptionMult
     Public WithEvents lblDates_1 As System.Windows.Forms.Label
     Public WithEvents lblDates_0 As System.Windows.Forms.Label
     Friend WithEvents dtTo As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
-    Friend WithEvents cmdAddPunch As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdRunReport As Infragistics.Win.Misc.UltraButton
     Public WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents npEditTime As PureComponents.NicePanel.NicePanel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

@@ -166,11 +166,11 @@ Friend Class frmPrintOptionMult
 
 #End Region
 
-#Region " Add Punch "
+#Region " Run Report "
 
-    Private Sub cmdAddPunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPunch.Click
+    Private Sub cmdRunReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRunReport.Click
         ShowReport(New rptPayrollAllEmployees)
-    End Sub 'cmdAddPunch_Click
+    End Sub 'cmdRunReport_Click
 
 #End Region
 

@@ -46,7 +46,7 @@ Partial Class frmPrintOption
         Me.txtEmpID = New System.Windows.Forms.TextBox
         Me.npEditTime = New PureComponents.NicePanel.NicePanel
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.cmdAddPunch = New Infragistics.Win.Misc.UltraButton
+        Me.cmdRunReport = New Infragistics.Win.Misc.UltraButton
         Me.cmdCancel = New Infragistics.Win.Misc.UltraButton
         Me.dtTo = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
         Me.dtFrom = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
@@ -148,7 +148,7 @@ Partial Class frmPrintOption
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.cmdAddPunch)
+        Me.Panel2.Controls.Add(Me.cmdRunReport)
         Me.Panel2.Controls.Add(Me.cmdCancel)
         Me.Panel2.Controls.Add(Me.dtTo)
         Me.Panel2.Controls.Add(Me.dtFrom)
@@ -162,20 +162,20 @@ Partial Class frmPrintOption
         Me.Panel2.Size = New System.Drawing.Size(421, 173)
         Me.Panel2.TabIndex = 1
         '
-        'cmdAddPunch
+        'cmdRunReport
         '
-        Me.cmdAddPunch.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.cmdRunReport.Anchor = System.Windows.Forms.AnchorStyles.Right
         Appearance1.Image = CType(resources.GetObject("Appearance1.Image"), Object)
-        Me.cmdAddPunch.Appearance = Appearance1
-        Me.cmdAddPunch.BackColor = System.Drawing.Color.Silver
-        Me.cmdAddPunch.ButtonStyle = CType(14, Infragistics.Win.UIElementButtonStyle)
-        Me.cmdAddPunch.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdAddPunch.ImageSize = New System.Drawing.Size(32, 32)
-        Me.cmdAddPunch.Location = New System.Drawing.Point(15, 102)
-        Me.cmdAddPunch.Name = "cmdAddPunch"
-        Me.cmdAddPunch.Size = New System.Drawing.Size(140, 49)
-        Me.cmdAddPunch.TabIndex = 73
-        Me.cmdAddPunch.Text = "Run Report"
+        Me.cmdRunReport.Appearance = Appearance1
+        Me.cmdRunReport.BackColor = System.Drawing.Color.Silver
+        Me.cmdRunReport.ButtonStyle = CType(14, Infragistics.Win.UIElementButtonStyle)
+        Me.cmdRunReport.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdRunReport.ImageSize = New System.Drawing.Size(32, 32)
+        Me.cmdRunReport.Location = New System.Drawing.Point(15, 102)
+        Me.cmdRunReport.Name = "cmdRunReport"
+        Me.cmdRunReport.Size = New System.Drawing.Size(140, 49)
+        Me.cmdRunReport.TabIndex = 73
+        Me.cmdRunReport.Text = "Run Report"
         '
         'cmdCancel
         '
@@ -350,6 +350,6 @@ Partial Class frmPrintOption
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Public WithEvents lblDates_1 As System.Windows.Forms.Label
     Public WithEvents lblDates_0 As System.Windows.Forms.Label
-    Friend WithEvents cmdAddPunch As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdRunReport As Infragistics.Win.Misc.UltraButton
     Friend WithEvents cmdCancel As Infragistics.Win.Misc.UltraButton
 End Class

@@ -35,7 +35,7 @@ Partial Class frmPrintPayrollSum
         Dim FooterImage2 As PureComponents.NicePanel.HeaderImage = New PureComponents.NicePanel.HeaderImage
         Dim HeaderImage1 As PureComponents.NicePanel.HeaderImage = New PureComponents.NicePanel.HeaderImage
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.cmdAddPunch = New Infragistics.Win.Misc.UltraButton
+        Me.cmdRunReport = New Infragistics.Win.Misc.UltraButton
         Me.npEditTime = New PureComponents.NicePanel.NicePanel
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.cmdCancel = New Infragistics.Win.Misc.UltraButton
@@ -50,20 +50,20 @@ Partial Class frmPrintPayrollSum
         CType(Me.dtFrom, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'cmdAddPunch
+        'cmdRunReport
         '
-        Me.cmdAddPunch.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.cmdRunReport.Anchor = System.Windows.Forms.AnchorStyles.Right
         Appearance1.Image = CType(resources.GetObject("Appearance1.Image"), Object)
-        Me.cmdAddPunch.Appearance = Appearance1
-        Me.cmdAddPunch.BackColor = System.Drawing.Color.Silver
-        Me.cmdAddPunch.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Flat
-        Me.cmdAddPunch.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdAddPunch.ImageSize = New System.Drawing.Size(32, 32)
-        Me.cmdAddPunch.Location = New System.Drawing.Point(14, 66)
-        Me.cmdAddPunch.Name = "cmdAddPunch"
-        Me.cmdAddPunch.Size = New System.Drawing.Size(140, 49)
-        Me.cmdAddPunch.TabIndex = 73
-        Me.cmdAddPunch.Text = "Run Report"
+        Me.cmdRunReport.Appearance = Appearance1
+        Me.cmdRunReport.BackColor = System.Drawing.Color.Silver
+        Me.cmdRunReport.ButtonStyle = Infragistics.Win.UIElementButtonStyle.Flat
+        Me.cmdRunReport.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdRunReport.ImageSize = New System.Drawing.Size(32, 32)
+        Me.cmdRunReport.Location = New System.Drawing.Point(14, 66)
+        Me.cmdRunReport.Name = "cmdRunReport"
+        Me.cmdRunReport.Size = New System.Drawing.Size(140, 49)
+        Me.cmdRunReport.TabIndex = 73
+        Me.cmdRunReport.Text = "Run Report"
         '
         'npEditTime
         '
@@ -135,7 +135,7 @@ Partial Class frmPrintPayrollSum
         '
         'Panel2
         '
-        Me.Panel2.Controls.Add(Me.cmdAddPunch)
+        Me.Panel2.Controls.Add(Me.cmdRunReport)
         Me.Panel2.Controls.Add(Me.cmdCancel)
         Me.Panel2.Controls.Add(Me.dtTo)
         Me.Panel2.Controls.Add(Me.dtFrom)
@@ -251,7 +251,7 @@ Partial Class frmPrintPayrollSum
 
     End Sub
     Public WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents cmdAddPunch As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmdRunReport As Infragistics.Win.Misc.UltraButton
     Friend WithEvents npEditTime As PureComponents.NicePanel.NicePanel
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents cmdCancel As Infragistics.Win.Misc.UltraButton

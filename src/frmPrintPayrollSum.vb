@@ -124,7 +124,7 @@ Friend Class frmPrintPayrollSum
         End Try
     End Sub
 
-    Private Sub cmdAddPunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddPunch.Click
+    Private Sub cmdRunReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRunReport.Click
         ShowReport(New rptPayrollTotals)
     End Sub
 

@@ -46,8 +46,8 @@ Public Class ReportTests
         Dim lines As List(Of String) = Nothing, linesDayFirst As List(Of String) = Nothing
         dialogs.Answer(Of frmPrintOption)(Sub(f)
                                                f.ucEmployees.Rows.First(Function(r) r.Cells(0).Text = "Boss, Ann").Selected = True
-                                               lines = RunReport(f.dtFrom, f.dtTo, f.cmdAddPunch)
-                                               InCulture("en-GB", Sub() linesDayFirst = RunReport(f.dtFrom, f.dtTo, f.cmdAddPunch))
+                                               lines = RunReport(f.dtFrom, f.dtTo, f.cmdRunReport)
+                                               InCulture("en-GB", Sub() linesDayFirst = RunReport(f.dtFrom, f.dtTo, f.cmdRunReport))
                                                f.cmdCancel.PerformClick()
                                            End Sub)
         frmPrintOption.GlobalForm.ShowDialog()
@@ -64,7 +64,7 @@ Public Class ReportTests
     Public Sub MultipleEmployeeSummaryHasAGroupForEachEmployee()
         Dim lines As List(Of String) = Nothing
         dialogs.Answer(Of frmPrintOptionMult)(Sub(f)
-                                                   lines = RunReport(f.dtFrom, f.dtTo, f.cmdAddPunch)
+                                                   lines = RunReport(f.dtFrom, f.dtTo, f.cmdRunReport)
                                                    f.cmdCancel.PerformClick()
                                                End Sub)
         frmPrintOptionMult.GlobalForm.ShowDialog()
@@ -77,7 +77,7 @@ Public Class ReportTests
     Public Sub PayrollTotalsHaveALineForEachEmployee()
         Dim lines As List(Of String) = Nothing
         dialogs.Answer(Of frmPrintPayrollSum)(Sub(f)
-                                                   InCulture("en-GB", Sub() lines = RunReport(f.dtFrom, f.dtTo, f.cmdAddPunch))
+                                                   InCulture("en-GB", Sub() lines = RunReport(f.dtFrom, f.dtTo, f.cmdRunReport))
                                                    f.cmdCancel.PerformClick()
                                                End Sub)
         frmPrintPayrollSum.GlobalForm.ShowDialog()
