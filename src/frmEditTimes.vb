@@ -18,7 +18,7 @@ Friend Class frmEditTimes
 		End Set
 	End Property
 
-	Private Sub cmdAdd_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddPunch.Click
+	Private Sub cmdAddPunch_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAddPunch.Click
 		lPlaceHolder = 0
 		frmEditPunch.GlobalForm.ShowDialog()
 	End Sub
@@ -46,7 +46,7 @@ Friend Class frmEditTimes
 		End If
 	End Sub
 
-	Private Sub cmdFinished_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
+	Private Sub cmdCancel_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
 		Me.Close()
 	End Sub
 

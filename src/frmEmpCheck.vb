@@ -21,7 +21,7 @@ Friend Class frmEmpCheck
   End Property
 #End Region
 
-  Private Sub cmdFinished_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
+  Private Sub cmdCancel_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
     ' Clearing the shared form makes the next GlobalForm access build a new one.
     GlobalForm = Nothing
     Me.Close()

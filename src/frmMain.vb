@@ -280,7 +280,7 @@ Friend Class frmMain
         lblTime2.Text = TimeOfDay
     End Sub
 		
-	Private Sub txtSSN_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
+	Private Sub txtEmailAddress_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
 
         If eventArgs.KeyCode = System.Windows.Forms.Keys.Return Then
             Dim c As New csData

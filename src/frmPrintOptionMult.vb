@@ -33,11 +33,11 @@ Friend Class frmPrintOptionMult
 
 #Region " Load Form "
 
-    Private Sub frmPrintOption_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintOptionMult_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Defaults to the last seven days up to today.
         dtFrom.Value = DateAdd(DateInterval.Day, -7, Date.Today)
         dtTo.Value = Date.Today()
-    End Sub 'frmPrintOption_Load
+    End Sub 'frmPrintOptionMult_Load
 
 #End Region
 

@@ -19,7 +19,7 @@ Friend Class frmPrintPayrollSum
         End Set
     End Property
 
-    Private Sub frmPrintOption_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintPayrollSum_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The range defaults to the seven days before today through today.
         dtFrom.Value = DateAdd(DateInterval.Day, -7, Date.Today)
         dtTo.Value = Date.Today
