@@ -45,7 +45,7 @@ Friend Class frmEmpCheck
     Dim lstEditTimesDT As New DataTable("Employees")
     Dim idx As Integer = 0
     Dim tmpSQL As String = ""
-    Dim CalcModule As New csCalcTime
+    Dim objCalcTime As New csCalcTime
     Dim date1, date2 As String
 
     ' US date text in any culture, as the # date literals below are read.
@@ -87,10 +87,10 @@ Friend Class frmEmpCheck
       If tmpRow.Item(4).ToString <> vbNullString Then
         If tmpRow.Item(6).ToString <> vbNullString Then
 
-          ' The raw date-time values must reach CalcModule before columns 4 and 6 are overwritten
+          ' The raw date-time values must reach objCalcTime before columns 4 and 6 are overwritten
           ' with date-only text below.
-          CalcModule.DateIn = tmpRow.Item(4)
-          CalcModule.DateOut = tmpRow.Item(6)
+          objCalcTime.DateIn = tmpRow.Item(4)
+          objCalcTime.DateOut = tmpRow.Item(6)
 
           ' Column 4 has to be read for its time before the next line replaces it with the date.
           tmpRow.Item(5) = Format(Convert.ToDateTime(tmpRow.Item(4)).TimeOfDay.ToString, "Long Time")
@@ -99,8 +99,8 @@ Friend Class frmEmpCheck
           tmpRow.Item(7) = Format(Convert.ToDateTime(tmpRow.Item(6)).TimeOfDay.ToString, "Long Time")
           tmpRow.Item(6) = Format(Convert.ToDateTime(tmpRow.Item(6)).Date.ToString, "Short Date")
 
-          CalcModule.CalcAll()
-          tmpRow.Item(8) = CalcModule.DaysHours
+          objCalcTime.CalcAll()
+          tmpRow.Item(8) = objCalcTime.DaysHours
         End If
       End If
 

@@ -69,7 +69,7 @@ Friend Class frmMain
 
     Private Sub cmdClockin_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClockin.Click
         Dim c As New csData()
-        Dim DayDateTime As String = ""
+        Dim sSql As String = ""
 
         'Are they trying to Clock them in without selecting an employee first?
         If npMain.FooterText = "Waiting ........." Then
@@ -82,11 +82,11 @@ Friend Class frmMain
 
         'Is the password is correct?
         ElseIf CheckEmpPassword(lstEmployees.Selected.Rows(0).Cells(0).Text) = True Then
-            DayDateTime = "INSERT INTO [tblRenreFen] "
-            DayDateTime &= "([EmpID], [Clockin] ,[TransTypeID]) "
-            DayDateTime &= "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text & ", '" & Now.ToString & "',0 )"
+            sSql = "INSERT INTO [tblRenreFen] "
+            sSql &= "([EmpID], [Clockin] ,[TransTypeID]) "
+            sSql &= "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text & ", '" & Now.ToString & "',0 )"
 
-            c.UpdateData(DayDateTime) 'This runs tht query.
+            c.UpdateData(sSql) 'This runs tht query.
             MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text & " was Clock In at " & TimeOfDay & " on " & Today & ".")
         End If
 
@@ -99,7 +99,7 @@ Friend Class frmMain
     Private Sub cmdClockOut_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClockOut.Click
         Dim c As New csData
         Dim dr As DataRow
-        Dim DayDateTime As String = ""
+        Dim sSql As String = ""
 
         If npMain.FooterText = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
@@ -114,12 +114,12 @@ Friend Class frmMain
             'Now we need to find what the PlaceHolder number is for the last entry of punched in time
             Dim dt As New DataTable("Employee")
 
-            DayDateTime = "SELECT PlaceHolder " & _
+            sSql = "SELECT PlaceHolder " & _
             "FROM tblRenreFen " & _
             "WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text & _
             ") AND ((ClockOut) Is Null))"
 
-            dt = c.FillDataTable(DayDateTime)
+            dt = c.FillDataTable(sSql)
 
             'Already clocked out (e.g. at another terminal)? Then there is no open punch to close.
             If dt.Rows.Count = 0 Then
@@ -127,11 +127,11 @@ Friend Class frmMain
             Else
                 dr = dt.Rows(0)
 
-                DayDateTime = "UPDATE tblRenreFen "
-                DayDateTime &= "SET  [ClockOut] = '" & Now.ToString & "' "
-                DayDateTime &= " WHERE PlaceHolder = " & dr(0).ToString
+                sSql = "UPDATE tblRenreFen "
+                sSql &= "SET  [ClockOut] = '" & Now.ToString & "' "
+                sSql &= " WHERE PlaceHolder = " & dr(0).ToString
 
-                c.UpdateData(DayDateTime) 'This runs tht query.
+                c.UpdateData(sSql) 'This runs tht query.
 
                 MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(0).Text & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
             End If
@@ -291,8 +291,6 @@ Friend Class frmMain
             Dim dtEmpLookup As New DataTable("EmpID")
             Dim dtTime As New DataTable("Employee")
 
-            Dim DayDateTime As String = ""
-
             sSql = "Select EmpID, FirstName, LastName From tblEmpEmployees Where EmailAddr = '" & Replace(txtEmailAddress.Text, "'", "''") & "'"
             dtEmpLookup = c.FillDataTable(sSql)
 
@@ -327,11 +325,11 @@ Friend Class frmMain
                     MessageBox.Show("Employee " & sMsg & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
                 Else
 
-                    DayDateTime = "INSERT INTO [tblRenreFen] "
-                    DayDateTime &= "([EmpID], [Clockin] ,[TransTypeID]) "
-                    DayDateTime &= "VALUES (" & sEmpID & ", '" & Now.ToString & "',0 )"
+                    sSql = "INSERT INTO [tblRenreFen] "
+                    sSql &= "([EmpID], [Clockin] ,[TransTypeID]) "
+                    sSql &= "VALUES (" & sEmpID & ", '" & Now.ToString & "',0 )"
 
-                    c.UpdateData(DayDateTime) 'This runs tht query.
+                    c.UpdateData(sSql) 'This runs tht query.
 
                     MessageBox.Show("Employee " & sMsg & " was Clock In at " & TimeOfDay & " on " & Today & ".")
 
@@ -624,13 +622,13 @@ Friend Class frmMain
     Private Sub GetSettings()
         Dim c As New csData
         Dim drRec As DataRow
-        Dim dtBook As New DataTable("Settings")
+        Dim dtSettings As New DataTable("Settings")
 
 
-        Dim getBooking As String = "Select ScreenOpt, PinCode From tblEmpCompanies "
-        dtBook = c.FillDataTable(getBooking)
+        Dim sSql As String = "Select ScreenOpt, PinCode From tblEmpCompanies "
+        dtSettings = c.FillDataTable(sSql)
 
-        drRec = dtBook.Rows(0)
+        drRec = dtSettings.Rows(0)
         If drRec("ScreenOpt").ToString = "1" Then
             Me.UseList = True
 
@@ -643,7 +641,7 @@ Friend Class frmMain
         Else
             Me.UsePin = False
         End If
-        dtBook = Nothing
+        dtSettings = Nothing
         drRec = Nothing
 
     End Sub

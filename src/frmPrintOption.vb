@@ -126,9 +126,9 @@ Friend Class frmPrintOption
         Try
             rpt.DataSource = dtReportData
 
-            Dim frmPreviewReport As New frmPreviewReport(rpt.Document, Me)
+            Dim frmReport As New frmPreviewReport(rpt.Document, Me)
 
-            frmPreviewReport.Show()
+            frmReport.Show()
             ' The preview form is created on rpt.Document before Run fills that document.
             rpt.Run(True)
 

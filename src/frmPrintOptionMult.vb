@@ -152,8 +152,8 @@ Friend Class frmPrintOptionMult
             data = Nothing
 
             rpt.DataSource = dtReportData
-            Dim sectionPreviewForm As New frmPreviewReport(rpt.Document, Me)
-            sectionPreviewForm.Show()
+            Dim frmReport As New frmPreviewReport(rpt.Document, Me)
+            frmReport.Show()
             rpt.Run(True)
         Catch ex As DataDynamics.ActiveReports.ReportException
             MessageBox.Show(ex.ToString)
